@@ -85,11 +85,11 @@ Public Class JerichoActors1L2
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then
             ' This relative path resolves against the current working directory, not the
             ' executable's folder.
-            Panel1.BackgroundImage = Image.FromFile("images\jerichoactors1\Level2\jerichoactors1.png")
+            Panel1.BackgroundImage = Image.FromFile("images/jerichoactors1/Level2/jerichoactors1.png")
             ShowHelperToolStripMenuItem.Text = "Show Helper"
             Panel1.Visible = False
         Else
-            Panel1.BackgroundImage = Image.FromFile("images\jerichoactors1\Level2\jerichoactors1.png")
+            Panel1.BackgroundImage = Image.FromFile("images/jerichoactors1/Level2/jerichoactors1.png")
             ShowHelperToolStripMenuItem.Text = "Hide Helper"
             Panel1.Visible = True
         End If

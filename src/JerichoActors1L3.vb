@@ -143,11 +143,11 @@ Public Class JerichoActors1L3
         If (Me.ShowHelperToolStripMenuItem.Text = "Hide Helper") Then
             ' The relative path resolves against the current working directory. Image.FromFile
             ' throws if the file is missing, and it keeps the file open while the image is in use.
-            Me.Panel1.BackgroundImage = Image.FromFile("images\jerichoactors1\Level3\jerichoactors1.png")
+            Me.Panel1.BackgroundImage = Image.FromFile("images/jerichoactors1/Level3/jerichoactors1.png")
             Me.ShowHelperToolStripMenuItem.Text = "Show Helper"
             Me.Panel1.Visible = False
         Else
-            Me.Panel1.BackgroundImage = Image.FromFile("images\jerichoactors1\Level3\jerichoactors1.png")
+            Me.Panel1.BackgroundImage = Image.FromFile("images/jerichoactors1/Level3/jerichoactors1.png")
             Me.ShowHelperToolStripMenuItem.Text = "Hide Helper"
             Me.Panel1.Visible = True
         End If

@@ -42,11 +42,11 @@ Public Class JerichoActors2L1
         ' below exactly.
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then
             ' Relative path, resolved against the current working directory.
-            Panel1.BackgroundImage = Image.FromFile("images\jerichoactors2\level1\jerichoactors2.png")
+            Panel1.BackgroundImage = Image.FromFile("images/jerichoactors2/level1/jerichoactors2.png")
             ShowHelperToolStripMenuItem.Text = "Show Helper"
             Panel1.Visible = False
         Else
-            Panel1.BackgroundImage = Image.FromFile("images\jerichoactors2\level1\jerichoactors2.png")
+            Panel1.BackgroundImage = Image.FromFile("images/jerichoactors2/level1/jerichoactors2.png")
             ShowHelperToolStripMenuItem.Text = "Hide Helper"
             Panel1.Visible = True
         End If

@@ -76,11 +76,11 @@ Public Class JerichoActors2L2
         ' Helper".
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then
             ' The relative path resolves against the working directory, and a missing file throws.
-            Panel1.BackgroundImage = Image.FromFile("images\jerichoactors2\Level2\jerichoactors2.png")
+            Panel1.BackgroundImage = Image.FromFile("images/jerichoactors2/Level2/jerichoactors2.png")
             ShowHelperToolStripMenuItem.Text = "Show Helper"
             Panel1.Visible = False
         Else
-            Panel1.BackgroundImage = Image.FromFile("images\jerichoactors2\Level2\jerichoactors2.png")
+            Panel1.BackgroundImage = Image.FromFile("images/jerichoactors2/Level2/jerichoactors2.png")
             ShowHelperToolStripMenuItem.Text = "Hide Helper"
             Panel1.Visible = True
         End If

@@ -140,11 +140,11 @@ Public Class JerichoActors2L3
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then
             ' The path is relative to the current working directory. Image.FromFile throws if the
             ' file is missing.
-            Panel1.BackgroundImage = Image.FromFile("images\jerichoactors2\Level3\jerichoactors2.png")
+            Panel1.BackgroundImage = Image.FromFile("images/jerichoactors2/Level3/jerichoactors2.png")
             ShowHelperToolStripMenuItem.Text = "Show Helper"
             Panel1.Visible = False
         Else
-            Panel1.BackgroundImage = Image.FromFile("images\jerichoactors2\Level3\jerichoactors2.png")
+            Panel1.BackgroundImage = Image.FromFile("images/jerichoactors2/Level3/jerichoactors2.png")
             ShowHelperToolStripMenuItem.Text = "Hide Helper"
             ' Panel1 matches the 400×400 tile area and was added to Controls first, so it sits on
             ' top and covers the tiles.

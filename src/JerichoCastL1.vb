@@ -37,12 +37,12 @@ Public Class JerichoCastL1
     ' The menu text is the only record of whether the guide is showing, so Load must set it to
     ' agree with the hidden panel.
     If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then
-      Panel1.BackgroundImage = Drawing.Image.FromFile("images\jerichcast\level1\jerichocast.png")
+      Panel1.BackgroundImage = Drawing.Image.FromFile("images/jerichocast/level1/jerichocast.png")
       ShowHelperToolStripMenuItem.Text = "Show Helper"
       Panel1.Visible = False
 
     Else
-      Panel1.BackgroundImage = Drawing.Image.FromFile("images\jerichcast\level1\jerichocast.png")
+      Panel1.BackgroundImage = Drawing.Image.FromFile("images/jerichocast/level1/jerichocast.png")
       ShowHelperToolStripMenuItem.Text = "Hide Helper"
       ' Panel1 covers exactly the area of the four tiles, so while it shows, the tiles cannot be
       ' clicked.

@@ -100,12 +100,12 @@ Public Class JerichoCastL2
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then
             ' FromFile resolves this path against the working directory and throws if the file is
             ' missing.
-            Panel1.BackgroundImage = System.Drawing.Image.FromFile("images\jerichocast\Level2\jerichocast.png")
+            Panel1.BackgroundImage = System.Drawing.Image.FromFile("images/jerichocast/Level2/jerichocast.png")
 
             ShowHelperToolStripMenuItem.Text = "Show Helper"
             Panel1.Visible = False
         Else
-            Panel1.BackgroundImage = System.Drawing.Image.FromFile("images\jerichocast\Level2\jerichocast.png")
+            Panel1.BackgroundImage = System.Drawing.Image.FromFile("images/jerichocast/Level2/jerichocast.png")
 
             ShowHelperToolStripMenuItem.Text = "Hide Helper"
             ' Panel1 was added to the controls first, so it sits in front of the tiles and covers

@@ -121,11 +121,11 @@ Public Class JerichoCastL3
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then
             ' The path is relative and resolves against the current directory; if the file is
             ' missing, Image.FromFile throws FileNotFoundException.
-            Panel1.BackgroundImage = Image.FromFile("images\jerichocast\Level3\jerichocast.png")
+            Panel1.BackgroundImage = Image.FromFile("images/jerichocast/Level3/jerichocast.png")
             ShowHelperToolStripMenuItem.Text = "Show Helper"
             Panel1.Visible = False
         Else
-            Panel1.BackgroundImage = Image.FromFile("images\jerichocast\Level3\jerichocast.png")
+            Panel1.BackgroundImage = Image.FromFile("images/jerichocast/Level3/jerichocast.png")
             ShowHelperToolStripMenuItem.Text = "Hide Helper"
             ' Panel1 was added to Controls first, so it sits in front of every tile and covers the
             ' whole 400x400 board; while it is shown, no tile can be clicked.

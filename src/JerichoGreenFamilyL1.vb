@@ -45,11 +45,11 @@ Public Class JerichoGreenFamilyL1
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then
             ' This relative path resolves against the working directory, and a missing file
             ' throws.
-            Panel1.BackgroundImage = System.Drawing.Image.FromFile("images\jerichogreen\level1\jerichogreen.png")
+            Panel1.BackgroundImage = System.Drawing.Image.FromFile("images/jerichogreen/level1/jerichogreen.png")
             ShowHelperToolStripMenuItem.Text = "Show Helper"
             Panel1.Visible = False
         Else
-            Panel1.BackgroundImage = System.Drawing.Image.FromFile("images\jerichogreen\level1\jerichogreen.png")
+            Panel1.BackgroundImage = System.Drawing.Image.FromFile("images/jerichogreen/level1/jerichogreen.png")
             ShowHelperToolStripMenuItem.Text = "Hide Helper"
             Panel1.Visible = True
         End If

@@ -64,11 +64,11 @@ Public Class JerichoGreenFamilyL2
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then
             ' The path is relative, so it resolves against the current working directory;
             ' Image.FromFile throws if the file is missing.
-            Panel1.BackgroundImage = Image.FromFile("images\jerichogreen\Level2\jerichogreen.png")
+            Panel1.BackgroundImage = Image.FromFile("images/jerichogreen/Level2/jerichogreen.png")
             ShowHelperToolStripMenuItem.Text = "Show Helper"
             Panel1.Visible = False
         Else
-            Panel1.BackgroundImage = Image.FromFile("images\jerichogreen\Level2\jerichogreen.png")
+            Panel1.BackgroundImage = Image.FromFile("images/jerichogreen/Level2/jerichogreen.png")
             ShowHelperToolStripMenuItem.Text = "Hide Helper"
             Panel1.Visible = True
         End If

@@ -140,14 +140,14 @@ Public Class JerichoGreenFamilyL3
         ' The menu text is the only record of whether the preview is showing, so Load resets it
         ' along with Panel1.Visible.
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then
-            Panel1.BackgroundImage = Image.FromFile("images\jerichogreen\Level3\jerichogreen.png")
+            Panel1.BackgroundImage = Image.FromFile("images/jerichogreen/Level3/jerichogreen.png")
             ShowHelperToolStripMenuItem.Text = "Show Helper"
             Panel1.Visible = False
         Else
 
             ' The path is relative to the current directory, and Image.FromFile throws if the file
             ' is missing.
-            Panel1.BackgroundImage = Image.FromFile("images\jerichogreen\Level3\jerichogreen.png")
+            Panel1.BackgroundImage = Image.FromFile("images/jerichogreen/Level3/jerichogreen.png")
             ShowHelperToolStripMenuItem.Text = "Hide Helper"
             ' Panel1 was added to Controls first, so it is on top and covers the whole 400x400
             ' tile area while visible.

@@ -35,11 +35,11 @@ Public Class JerichoMainL1
         ' The caption doubles as the toggle state; it must equal "Hide Helper" exactly, or the
         ' panel can never be hidden again.
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then
-            Panel1.BackgroundImage = Image.FromFile("images\jerichomain\level1\jerichomain.png") : ShowHelperToolStripMenuItem.Text = "Show Helper" : Panel1.Visible = False
+            Panel1.BackgroundImage = Image.FromFile("images/jerichomain/level1/jerichomain.png") : ShowHelperToolStripMenuItem.Text = "Show Helper" : Panel1.Visible = False
         Else
             ' The path is relative to the working directory. The panel spans the whole tile grid,
             ' so showing it covers all four buttons.
-            Panel1.BackgroundImage = Image.FromFile("images\jerichomain\level1\jerichomain.png") : ShowHelperToolStripMenuItem.Text = "Hide Helper" : Panel1.Visible = True
+            Panel1.BackgroundImage = Image.FromFile("images/jerichomain/level1/jerichomain.png") : ShowHelperToolStripMenuItem.Text = "Hide Helper" : Panel1.Visible = True
         End If
     End Sub
 

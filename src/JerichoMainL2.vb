@@ -82,14 +82,14 @@ Public Class JerichoMainL2
         ' The toggle's state lives in the menu text, so this string must match the one set below
         ' exactly.
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then
-            Panel1.BackgroundImage = Image.FromFile("images\jerichomain\Level2\jerichomain.png")
+            Panel1.BackgroundImage = Image.FromFile("images/jerichomain/Level2/jerichomain.png")
             ShowHelperToolStripMenuItem.Text = "Show Helper"
             Panel1.Visible = False
 
         Else
             ' The path is relative to the current working directory. A missing file makes
             ' Image.FromFile throw.
-            Panel1.BackgroundImage = Image.FromFile("images\jerichomain\Level2\jerichomain.png")
+            Panel1.BackgroundImage = Image.FromFile("images/jerichomain/Level2/jerichomain.png")
             ShowHelperToolStripMenuItem.Text = "Hide Helper"
             ' Panel1 is above the tiles in z-order and spans the whole grid, so showing it also
             ' blocks tile clicks.

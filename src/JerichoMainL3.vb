@@ -121,11 +121,11 @@ Public Class JerichoMainL3
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then
             ' This relative path is resolved against the current working directory, and FromFile
             ' throws if the file is missing.
-            Panel1.BackgroundImage = Image.FromFile("images\jerichomain\Level3\jerichomain.png")
+            Panel1.BackgroundImage = Image.FromFile("images/jerichomain/Level3/jerichomain.png")
             ShowHelperToolStripMenuItem.Text = "Show Helper"
             Panel1.Visible = False
         Else
-            Panel1.BackgroundImage = Image.FromFile("images\jerichomain\Level3\jerichomain.png")
+            Panel1.BackgroundImage = Image.FromFile("images/jerichomain/Level3/jerichomain.png")
             ShowHelperToolStripMenuItem.Text = "Hide Helper"
             ' Panel1 covers exactly the 400x400 tile area and was added to Controls first, so it
             ' sits on top and blocks the tiles while shown.

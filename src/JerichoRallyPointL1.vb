@@ -33,11 +33,11 @@ Public Class JerichoRallyPointL1
         ' The menu text is the toggle state, so it must match exactly.
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then
             ' This relative path resolves against the working directory.
-            Panel1.BackgroundImage = Image.FromFile("images\jerichorallypoint\level1\jerichorallypoint.png") 'Set helper bg picture
+            Panel1.BackgroundImage = Image.FromFile("images/jerichorallypoint/level1/jerichorallypoint.png") 'Set helper bg picture
             ShowHelperToolStripMenuItem.Text = "Show Helper" 'Init back after click again.
             Panel1.Visible = False
         Else
-            Panel1.BackgroundImage = Image.FromFile("images\jerichorallypoint\level1\jerichorallypoint.png") 'Set helper bg picture
+            Panel1.BackgroundImage = Image.FromFile("images/jerichorallypoint/level1/jerichorallypoint.png") 'Set helper bg picture
             ShowHelperToolStripMenuItem.Text = "Hide Helper" 'Init back after click again.
             ' Panel1 is on top of and covers all four tiles.
             Panel1.Visible = True

@@ -85,11 +85,11 @@ Public Class JerichoRallyPointL2
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then
             ' Image.FromFile resolves this relative path against the working directory and throws
             ' if the file is missing.
-            Panel1.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level2\jerichorallypoint.png")
+            Panel1.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level2/jerichorallypoint.png")
             ShowHelperToolStripMenuItem.Text = "Show Helper"
             Panel1.Visible = False
         Else
-            Panel1.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level2\jerichorallypoint.png")
+            Panel1.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level2/jerichorallypoint.png")
             ShowHelperToolStripMenuItem.Text = "Hide Helper"
             ' Panel1 sits above and covers every tile while shown.
             Panel1.Visible = True

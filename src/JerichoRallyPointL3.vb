@@ -123,11 +123,11 @@ Public Class JerichoRallyPointL3
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then
             ' The path is relative to the working directory. If the file is missing, FromFile
             ' throws before the text or visibility change, so the toggle state stays as it was.
-            Panel1.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level3\jerichorallypoint.png")
+            Panel1.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level3/jerichorallypoint.png")
             ShowHelperToolStripMenuItem.Text = "Show Helper"
             Panel1.Visible = False
         Else
-            Panel1.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level3\jerichorallypoint.png")
+            Panel1.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level3/jerichorallypoint.png")
             ShowHelperToolStripMenuItem.Text = "Hide Helper"
             Panel1.Visible = True
         End If

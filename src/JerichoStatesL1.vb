@@ -1,8 +1,8 @@
 Public Class JerichoStatesL1
     Private Sub b1_Click(sender As Object, e As EventArgs) Handles b1.Click
 
-        ' b1 is toggled twice and ends unchanged; only its neighbours b2 and b3 flip. The other
-        ' handlers follow the same pattern.
+        ' b1 slides into whichever of its neighbours b2 and b3 is the gap. The other handlers
+        ' follow the same pattern.
         js1cblev1(b1, b2)
         js1cblev1(b1, b3)
 
@@ -35,8 +35,7 @@ Public Class JerichoStatesL1
     End Sub
 
     Private Sub JerichoStatesL1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Runs while the menu still shows its designer text, so the helper panel is moved off the
-        ' form.
+        ' Shuffles the tiles; the helper panel starts hidden.
         js1rLev1()
 
         ShowHelperToolStripMenuItem.Text = "Show Helper"
@@ -45,16 +44,15 @@ Public Class JerichoStatesL1
     End Sub
 
     Private Sub ShowHelperToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShowHelperToolStripMenuItem.Click
-        ' The menu text is the only record of whether the helper is shown, and js1fnLev1 tests for
-        ' this exact string.
+        ' The menu text is the only record of whether the helper is shown.
         If Me.ShowHelperToolStripMenuItem.Text = "Hide Helper" Then
             ' The path is relative to the working directory; FromFile throws if the file is
             ' missing.
-            Panel1.BackgroundImage = System.Drawing.Image.FromFile("images\jerichomain\level1\jerichomain.png")
+            Panel1.BackgroundImage = System.Drawing.Image.FromFile("images/jerichomain/level1/jerichomain.png")
             Me.ShowHelperToolStripMenuItem.Text = "Show Helper"
             Panel1.Visible = False
         Else
-            Panel1.BackgroundImage = System.Drawing.Image.FromFile("images\jerichomain\level1\jerichomain.png")
+            Panel1.BackgroundImage = System.Drawing.Image.FromFile("images/jerichomain/level1/jerichomain.png")
             Me.ShowHelperToolStripMenuItem.Text = "Hide Helper"
             Panel1.Visible = True
         End If

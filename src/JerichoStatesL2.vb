@@ -82,14 +82,14 @@ Public Class JerichoStatesL2
     Private Sub ShowHelperToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShowHelperToolStripMenuItem.Click
         ' Changing either caption string breaks this toggle.
         If Me.ShowHelperToolStripMenuItem.Text = "Hide Helper" Then
-            Me.Panel1.BackgroundImage = Image.FromFile("images\jerichostates\Level2\jerichostates.png")
+            Me.Panel1.BackgroundImage = Image.FromFile("images/jerichostates/Level2/jerichostates.png")
             Me.ShowHelperToolStripMenuItem.Text = "Show Helper"
             Me.Panel1.Visible = False
         Else
 
             ' The relative path resolves against the working directory; FromFile throws if the
             ' file is missing.
-            Me.Panel1.BackgroundImage = Image.FromFile("images\jerichostates\Level2\jerichostates.png")
+            Me.Panel1.BackgroundImage = Image.FromFile("images/jerichostates/Level2/jerichostates.png")
             Me.ShowHelperToolStripMenuItem.Text = "Hide Helper"
             ' Panel1 covers the grid area and sits above the tiles, so while shown it takes their
             ' clicks.

@@ -157,7 +157,7 @@ Public Class JerichoStatesL3
 
             ' The relative path is resolved against the process's current directory, not the
             ' executable's folder.
-            Panel1.BackgroundImage = System.Drawing.Image.FromFile("images\jerichostates\Level3\jerichostates.png")
+            Panel1.BackgroundImage = System.Drawing.Image.FromFile("images/jerichostates/Level3/jerichostates.png")
 
             ShowHelperToolStripMenuItem.Text = "Show Helper"
 
@@ -165,7 +165,7 @@ Public Class JerichoStatesL3
 
         Else
 
-            Panel1.BackgroundImage = System.Drawing.Image.FromFile("images\jerichostates\Level3\jerichostates.png")
+            Panel1.BackgroundImage = System.Drawing.Image.FromFile("images/jerichostates/Level3/jerichostates.png")
             ShowHelperToolStripMenuItem.Text = "Hide Helper"
 
             Panel1.Visible = True

@@ -9,7 +9,7 @@ Module MJerichoActors1L2
             bt2.Text = bt1.Text
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
-            bt1.BackgroundImage = Image.FromFile("images\jerichoactors1\Level2\9.gif")
+            bt1.BackgroundImage = Image.FromFile("images/jerichoactors1/Level2/9.gif")
         End If
     End Sub
 
@@ -38,24 +38,24 @@ Module MJerichoActors1L2
             End If
         End While
         JerichoActors1L2.b1.Text = num(1)
-        JerichoActors1L2.b1.BackgroundImage = Image.FromFile("images\jerichoactors1\Level2\" & num(1) & ".gif")
+        JerichoActors1L2.b1.BackgroundImage = Image.FromFile("images/jerichoactors1/Level2/" & num(1) & ".gif")
         JerichoActors1L2.b2.Text = num(2)
-        JerichoActors1L2.b2.BackgroundImage = Image.FromFile("images\jerichoactors1\Level2\" & num(2) & ".gif")
+        JerichoActors1L2.b2.BackgroundImage = Image.FromFile("images/jerichoactors1/Level2/" & num(2) & ".gif")
         JerichoActors1L2.b3.Text = num(3)
-        JerichoActors1L2.b3.BackgroundImage = Image.FromFile("images\jerichoactors1\Level2\" & num(3) & ".gif")
+        JerichoActors1L2.b3.BackgroundImage = Image.FromFile("images/jerichoactors1/Level2/" & num(3) & ".gif")
         JerichoActors1L2.b4.Text = num(4)
-        JerichoActors1L2.b4.BackgroundImage = Image.FromFile("images\jerichoactors1\Level2\" & num(4) & ".gif")
+        JerichoActors1L2.b4.BackgroundImage = Image.FromFile("images/jerichoactors1/Level2/" & num(4) & ".gif")
         JerichoActors1L2.b5.Text = num(5)
-        JerichoActors1L2.b5.BackgroundImage = Image.FromFile("images\jerichoactors1\Level2\" & num(5) & ".gif")
+        JerichoActors1L2.b5.BackgroundImage = Image.FromFile("images/jerichoactors1/Level2/" & num(5) & ".gif")
         JerichoActors1L2.b6.Text = num(6)
-        JerichoActors1L2.b6.BackgroundImage = Image.FromFile("images\jerichoactors1\Level2\" & num(6) & ".gif")
+        JerichoActors1L2.b6.BackgroundImage = Image.FromFile("images/jerichoactors1/Level2/" & num(6) & ".gif")
         JerichoActors1L2.b7.Text = num(7)
-        JerichoActors1L2.b7.BackgroundImage = Image.FromFile("images\jerichoactors1\Level2\" & num(7) & ".gif")
+        JerichoActors1L2.b7.BackgroundImage = Image.FromFile("images/jerichoactors1/Level2/" & num(7) & ".gif")
         JerichoActors1L2.b8.Text = num(8)
-        JerichoActors1L2.b8.BackgroundImage = Image.FromFile("images\jerichoactors1\Level2\" & num(8) & ".gif")
+        JerichoActors1L2.b8.BackgroundImage = Image.FromFile("images/jerichoactors1/Level2/" & num(8) & ".gif")
         ' The empty slot always starts in the last position, b9.
         JerichoActors1L2.b9.Text = ""
-        JerichoActors1L2.b9.BackgroundImage = Image.FromFile("images\jerichoactors1\Level2\9.gif")
+        JerichoActors1L2.b9.BackgroundImage = Image.FromFile("images/jerichoactors1/Level2/9.gif")
     End Sub
 
     Sub ja12cfnLev1()

@@ -9,7 +9,7 @@ Module MJerichoActors2L1
             bt2.Text = bt1.Text
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
-            bt1.BackgroundImage = Image.FromFile("images\jerichoactors2\level1\4.gif")
+            bt1.BackgroundImage = Image.FromFile("images/jerichoactors2/level1/4.gif")
         End If
     End Sub
 
@@ -38,13 +38,13 @@ Module MJerichoActors2L1
             End If
         End While
         JerichoActors2L1.b1.Text = num(1)
-        JerichoActors2L1.b1.BackgroundImage = Image.FromFile("images\jerichoactors2\level1\" & num(1) & ".gif")
+        JerichoActors2L1.b1.BackgroundImage = Image.FromFile("images/jerichoactors2/level1/" & num(1) & ".gif")
         JerichoActors2L1.b2.Text = num(2)
-        JerichoActors2L1.b2.BackgroundImage = Image.FromFile("images\jerichoactors2\level1\" & num(2) & ".gif")
+        JerichoActors2L1.b2.BackgroundImage = Image.FromFile("images/jerichoactors2/level1/" & num(2) & ".gif")
         JerichoActors2L1.b3.Text = num(3)
-        JerichoActors2L1.b3.BackgroundImage = Image.FromFile("images\jerichoactors2\level1\" & num(3) & ".gif")
+        JerichoActors2L1.b3.BackgroundImage = Image.FromFile("images/jerichoactors2/level1/" & num(3) & ".gif")
         JerichoActors2L1.b4.Text = ""
-        JerichoActors2L1.b4.BackgroundImage = Image.FromFile("images\jerichoactors2\level1\4.gif")
+        JerichoActors2L1.b4.BackgroundImage = Image.FromFile("images/jerichoactors2/level1/4.gif")
     End Sub
 
     Sub ja21fnLev1()

@@ -13,7 +13,7 @@ Module MJerichoActors2L2
             bt1.Text = ""
             ' The vacated button always shows 9.gif, the picture used for the empty slot on this
             ' 3x3 board.
-            bt1.BackgroundImage = Image.FromFile("images\jerichoactors2\Level2\9.gif")
+            bt1.BackgroundImage = Image.FromFile("images/jerichoactors2/Level2/9.gif")
 
         End If
 
@@ -63,31 +63,31 @@ Module MJerichoActors2L2
 
         ' The Integer becomes text such as "3", which is what the win check compares against.
         JerichoActors2L2.b1.Text = ja2cso(1)
-        JerichoActors2L2.b1.BackgroundImage = Image.FromFile("images\jerichoactors2\Level2\" & ja2cso(1) & ".gif")
+        JerichoActors2L2.b1.BackgroundImage = Image.FromFile("images/jerichoactors2/Level2/" & ja2cso(1) & ".gif")
 
         JerichoActors2L2.b2.Text = ja2cso(2)
-        JerichoActors2L2.b2.BackgroundImage = Image.FromFile("images\jerichoactors2\Level2\" & ja2cso(2) & ".gif")
+        JerichoActors2L2.b2.BackgroundImage = Image.FromFile("images/jerichoactors2/Level2/" & ja2cso(2) & ".gif")
 
         JerichoActors2L2.b3.Text = ja2cso(3)
-        JerichoActors2L2.b3.BackgroundImage = Image.FromFile("images\jerichoactors2\Level2\" & ja2cso(3) & ".gif")
+        JerichoActors2L2.b3.BackgroundImage = Image.FromFile("images/jerichoactors2/Level2/" & ja2cso(3) & ".gif")
 
         JerichoActors2L2.b4.Text = ja2cso(4)
-        JerichoActors2L2.b4.BackgroundImage = Image.FromFile("images\jerichoactors2\Level2\" & ja2cso(4) & ".gif")
+        JerichoActors2L2.b4.BackgroundImage = Image.FromFile("images/jerichoactors2/Level2/" & ja2cso(4) & ".gif")
 
         JerichoActors2L2.b5.Text = ja2cso(5)
-        JerichoActors2L2.b5.BackgroundImage = Image.FromFile("images\jerichoactors2\Level2\" & ja2cso(5) & ".gif")
+        JerichoActors2L2.b5.BackgroundImage = Image.FromFile("images/jerichoactors2/Level2/" & ja2cso(5) & ".gif")
 
         JerichoActors2L2.b6.Text = ja2cso(6)
-        JerichoActors2L2.b6.BackgroundImage = Image.FromFile("images\jerichoactors2\Level2\" & ja2cso(6) & ".gif")
+        JerichoActors2L2.b6.BackgroundImage = Image.FromFile("images/jerichoactors2/Level2/" & ja2cso(6) & ".gif")
 
         JerichoActors2L2.b7.Text = ja2cso(7)
-        JerichoActors2L2.b7.BackgroundImage = Image.FromFile("images\jerichoactors2\Level2\" & ja2cso(7) & ".gif")
+        JerichoActors2L2.b7.BackgroundImage = Image.FromFile("images/jerichoactors2/Level2/" & ja2cso(7) & ".gif")
 
         JerichoActors2L2.b8.Text = ja2cso(8)
-        JerichoActors2L2.b8.BackgroundImage = Image.FromFile("images\jerichoactors2\Level2\" & ja2cso(8) & ".gif")
+        JerichoActors2L2.b8.BackgroundImage = Image.FromFile("images/jerichoactors2/Level2/" & ja2cso(8) & ".gif")
 
         JerichoActors2L2.b9.Text = ""
-        JerichoActors2L2.b9.BackgroundImage = Image.FromFile("images\jerichoactors2\Level2\9.gif")
+        JerichoActors2L2.b9.BackgroundImage = Image.FromFile("images/jerichoactors2/Level2/9.gif")
 
     End Sub
     ''' <summary>

@@ -12,7 +12,7 @@ Module MjerichoActors2L3
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
             ' The vacated button gets 16.gif, the image used for the blank on this 4x4 board.
-            bt1.BackgroundImage = Image.FromFile("images\jerichoactors2\Level3\16.gif")
+            bt1.BackgroundImage = Image.FromFile("images/jerichoactors2/Level3/16.gif")
 
         End If
 
@@ -64,52 +64,52 @@ Module MjerichoActors2L3
         ' Text receives the number as a string such as "12", matching the strings compared in
         ' ja23fnLev2.
         JerichoActors2L3.b1.Text = ja3cso(1)
-        JerichoActors2L3.b1.BackgroundImage = Image.FromFile("images\jerichoactors2\Level3\" & ja3cso(1) & ".gif")
+        JerichoActors2L3.b1.BackgroundImage = Image.FromFile("images/jerichoactors2/Level3/" & ja3cso(1) & ".gif")
 
         JerichoActors2L3.b2.Text = ja3cso(2)
-        JerichoActors2L3.b2.BackgroundImage = Image.FromFile("images\jerichoactors2\Level3\" & ja3cso(2) & ".gif")
+        JerichoActors2L3.b2.BackgroundImage = Image.FromFile("images/jerichoactors2/Level3/" & ja3cso(2) & ".gif")
 
         JerichoActors2L3.b3.Text = ja3cso(3)
-        JerichoActors2L3.b3.BackgroundImage = Image.FromFile("images\jerichoactors2\Level3\" & ja3cso(3) & ".gif")
+        JerichoActors2L3.b3.BackgroundImage = Image.FromFile("images/jerichoactors2/Level3/" & ja3cso(3) & ".gif")
 
         JerichoActors2L3.b4.Text = ja3cso(4)
-        JerichoActors2L3.b4.BackgroundImage = Image.FromFile("images\jerichoactors2\Level3\" & ja3cso(4) & ".gif")
+        JerichoActors2L3.b4.BackgroundImage = Image.FromFile("images/jerichoactors2/Level3/" & ja3cso(4) & ".gif")
 
         JerichoActors2L3.b5.Text = ja3cso(5)
-        JerichoActors2L3.b5.BackgroundImage = Image.FromFile("images\jerichoactors2\Level3\" & ja3cso(5) & ".gif")
+        JerichoActors2L3.b5.BackgroundImage = Image.FromFile("images/jerichoactors2/Level3/" & ja3cso(5) & ".gif")
 
         JerichoActors2L3.b6.Text = ja3cso(6)
-        JerichoActors2L3.b6.BackgroundImage = Image.FromFile("images\jerichoactors2\Level3\" & ja3cso(6) & ".gif")
+        JerichoActors2L3.b6.BackgroundImage = Image.FromFile("images/jerichoactors2/Level3/" & ja3cso(6) & ".gif")
 
         JerichoActors2L3.b7.Text = ja3cso(7)
-        JerichoActors2L3.b7.BackgroundImage = Image.FromFile("images\jerichoactors2\Level3\" & ja3cso(7) & ".gif")
+        JerichoActors2L3.b7.BackgroundImage = Image.FromFile("images/jerichoactors2/Level3/" & ja3cso(7) & ".gif")
 
         JerichoActors2L3.b8.Text = ja3cso(8)
-        JerichoActors2L3.b8.BackgroundImage = Image.FromFile("images\jerichoactors2\Level3\" & ja3cso(8) & ".gif")
+        JerichoActors2L3.b8.BackgroundImage = Image.FromFile("images/jerichoactors2/Level3/" & ja3cso(8) & ".gif")
 
         JerichoActors2L3.b9.Text = ja3cso(9)
-        JerichoActors2L3.b9.BackgroundImage = Image.FromFile("images\jerichoactors2\Level3\" & ja3cso(9) & ".gif")
+        JerichoActors2L3.b9.BackgroundImage = Image.FromFile("images/jerichoactors2/Level3/" & ja3cso(9) & ".gif")
 
         JerichoActors2L3.b10.Text = ja3cso(10)
-        JerichoActors2L3.b10.BackgroundImage = Image.FromFile("images\jerichoactors2\Level3\" & ja3cso(10) & ".gif")
+        JerichoActors2L3.b10.BackgroundImage = Image.FromFile("images/jerichoactors2/Level3/" & ja3cso(10) & ".gif")
 
         JerichoActors2L3.b11.Text = ja3cso(11)
-        JerichoActors2L3.b11.BackgroundImage = Image.FromFile("images\jerichoactors2\Level3\" & ja3cso(11) & ".gif")
+        JerichoActors2L3.b11.BackgroundImage = Image.FromFile("images/jerichoactors2/Level3/" & ja3cso(11) & ".gif")
 
         JerichoActors2L3.b12.Text = ja3cso(12)
-        JerichoActors2L3.b12.BackgroundImage = Image.FromFile("images\jerichoactors2\Level3\" & ja3cso(12) & ".gif")
+        JerichoActors2L3.b12.BackgroundImage = Image.FromFile("images/jerichoactors2/Level3/" & ja3cso(12) & ".gif")
 
         JerichoActors2L3.b13.Text = ja3cso(13)
-        JerichoActors2L3.b13.BackgroundImage = Image.FromFile("images\jerichoactors2\Level3\" & ja3cso(13) & ".gif")
+        JerichoActors2L3.b13.BackgroundImage = Image.FromFile("images/jerichoactors2/Level3/" & ja3cso(13) & ".gif")
 
         JerichoActors2L3.b14.Text = ja3cso(14)
-        JerichoActors2L3.b14.BackgroundImage = Image.FromFile("images\jerichoactors2\Level3\" & ja3cso(14) & ".gif")
+        JerichoActors2L3.b14.BackgroundImage = Image.FromFile("images/jerichoactors2/Level3/" & ja3cso(14) & ".gif")
 
         JerichoActors2L3.b15.Text = ja3cso(15)
-        JerichoActors2L3.b15.BackgroundImage = Image.FromFile("images\jerichoactors2\Level3\" & ja3cso(15) & ".gif")
+        JerichoActors2L3.b15.BackgroundImage = Image.FromFile("images/jerichoactors2/Level3/" & ja3cso(15) & ".gif")
 
         JerichoActors2L3.b16.Text = ""
-        JerichoActors2L3.b16.BackgroundImage = Image.FromFile("images\jerichoactors2\Level3\16.gif")
+        JerichoActors2L3.b16.BackgroundImage = Image.FromFile("images/jerichoactors2/Level3/16.gif")
 
     End Sub
     ''' <summary>

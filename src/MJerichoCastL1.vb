@@ -10,7 +10,7 @@ Module MJerichoCastL1
             bt2.Text = bt1.Text
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
-            bt1.BackgroundImage = Image.FromFile("images\jerichocast\level1\4.gif")
+            bt1.BackgroundImage = Image.FromFile("images/jerichocast/level1/4.gif")
 
         End If
 
@@ -56,16 +56,16 @@ Module MJerichoCastL1
 
 
         JerichoCastL1.b1.Text = jc1cso(1)
-        JerichoCastL1.b1.BackgroundImage = Image.FromFile("images\jerichocast\level1\" & jc1cso(1) & ".gif")
+        JerichoCastL1.b1.BackgroundImage = Image.FromFile("images/jerichocast/level1/" & jc1cso(1) & ".gif")
 
         JerichoCastL1.b2.Text = jc1cso(2)
-        JerichoCastL1.b2.BackgroundImage = Image.FromFile("images\jerichocast\level1\" & jc1cso(2) & ".gif")
+        JerichoCastL1.b2.BackgroundImage = Image.FromFile("images/jerichocast/level1/" & jc1cso(2) & ".gif")
 
         JerichoCastL1.b3.Text = jc1cso(3)
-        JerichoCastL1.b3.BackgroundImage = Image.FromFile("images\jerichocast\level1\" & jc1cso(3) & ".gif")
+        JerichoCastL1.b3.BackgroundImage = Image.FromFile("images/jerichocast/level1/" & jc1cso(3) & ".gif")
 
         JerichoCastL1.b4.Text = ""
-        JerichoCastL1.b4.BackgroundImage = Image.FromFile("images\jerichocast\level1\4.gif")
+        JerichoCastL1.b4.BackgroundImage = Image.FromFile("images/jerichocast/level1/4.gif")
 
 
     End Sub

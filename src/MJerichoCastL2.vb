@@ -10,7 +10,7 @@ Module MJerichoCastL2
             bt2.Text = bt1.Text
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
-            bt1.BackgroundImage = Image.FromFile("images\jerichocast\Level2\9.gif")
+            bt1.BackgroundImage = Image.FromFile("images/jerichocast/Level2/9.gif")
 
         End If
 
@@ -58,31 +58,31 @@ Module MJerichoCastL2
 
         ' The number converts to a string like "6", the form the win check compares.
         JerichoCastL2.b1.Text = jccso(1)
-        JerichoCastL2.b1.BackgroundImage = Image.FromFile("images\jerichocast\Level2\" & jccso(1) & ".gif")
+        JerichoCastL2.b1.BackgroundImage = Image.FromFile("images/jerichocast/Level2/" & jccso(1) & ".gif")
 
         JerichoCastL2.b2.Text = jccso(2)
-        JerichoCastL2.b2.BackgroundImage = Image.FromFile("images\jerichocast\Level2\" & jccso(2) & ".gif")
+        JerichoCastL2.b2.BackgroundImage = Image.FromFile("images/jerichocast/Level2/" & jccso(2) & ".gif")
 
         JerichoCastL2.b3.Text = jccso(3)
-        JerichoCastL2.b3.BackgroundImage = Image.FromFile("images\jerichocast\Level2\" & jccso(3) & ".gif")
+        JerichoCastL2.b3.BackgroundImage = Image.FromFile("images/jerichocast/Level2/" & jccso(3) & ".gif")
 
         JerichoCastL2.b4.Text = jccso(4)
-        JerichoCastL2.b4.BackgroundImage = Image.FromFile("images\jerichocast\Level2\" & jccso(4) & ".gif")
+        JerichoCastL2.b4.BackgroundImage = Image.FromFile("images/jerichocast/Level2/" & jccso(4) & ".gif")
 
         JerichoCastL2.b5.Text = jccso(5)
-        JerichoCastL2.b5.BackgroundImage = Image.FromFile("images\jerichocast\Level2\" & jccso(5) & ".gif")
+        JerichoCastL2.b5.BackgroundImage = Image.FromFile("images/jerichocast/Level2/" & jccso(5) & ".gif")
 
         JerichoCastL2.b6.Text = jccso(6)
-        JerichoCastL2.b6.BackgroundImage = Image.FromFile("images\jerichocast\Level2\" & jccso(6) & ".gif")
+        JerichoCastL2.b6.BackgroundImage = Image.FromFile("images/jerichocast/Level2/" & jccso(6) & ".gif")
 
         JerichoCastL2.b7.Text = jccso(7)
-        JerichoCastL2.b7.BackgroundImage = Image.FromFile("images\jerichocast\Level2\" & jccso(7) & ".gif")
+        JerichoCastL2.b7.BackgroundImage = Image.FromFile("images/jerichocast/Level2/" & jccso(7) & ".gif")
 
         JerichoCastL2.b8.Text = jccso(8)
-        JerichoCastL2.b8.BackgroundImage = Image.FromFile("images\jerichocast\Level2\" & jccso(8) & ".gif")
+        JerichoCastL2.b8.BackgroundImage = Image.FromFile("images/jerichocast/Level2/" & jccso(8) & ".gif")
 
         JerichoCastL2.b9.Text = ""
-        JerichoCastL2.b9.BackgroundImage = Image.FromFile("images\jerichocast\Level2\9.gif")
+        JerichoCastL2.b9.BackgroundImage = Image.FromFile("images/jerichocast/Level2/9.gif")
 
     End Sub
     ''' <summary>

@@ -10,7 +10,7 @@ Module MJerichoGreenFamilyL1
             bt1.Text = ""
             ' The vacated cell gets the blank picture, 4.gif, read from a path relative to the
             ' working directory.
-            bt1.BackgroundImage = Image.FromFile("images\jerichogreen\level1\4.gif")
+            bt1.BackgroundImage = Image.FromFile("images/jerichogreen/level1/4.gif")
         End If
     End Sub 'first level block cases 
     ''' <summary>
@@ -44,13 +44,13 @@ Module MJerichoGreenFamilyL1
             End If
         Loop
         JerichoGreenFamilyL1.b1.Text = abc(1)
-        JerichoGreenFamilyL1.b1.BackgroundImage = Image.FromFile("images\jerichogreen\level1\" & abc(1) & ".gif")
+        JerichoGreenFamilyL1.b1.BackgroundImage = Image.FromFile("images/jerichogreen/level1/" & abc(1) & ".gif")
         JerichoGreenFamilyL1.b2.Text = abc(2)
-        JerichoGreenFamilyL1.b2.BackgroundImage = Image.FromFile("images\jerichogreen\level1\" & abc(2) & ".gif")
+        JerichoGreenFamilyL1.b2.BackgroundImage = Image.FromFile("images/jerichogreen/level1/" & abc(2) & ".gif")
         JerichoGreenFamilyL1.b3.Text = abc(3)
-        JerichoGreenFamilyL1.b3.BackgroundImage = Image.FromFile("images\jerichogreen\level1\" & abc(3) & ".gif")
+        JerichoGreenFamilyL1.b3.BackgroundImage = Image.FromFile("images/jerichogreen/level1/" & abc(3) & ".gif")
         JerichoGreenFamilyL1.b4.Text = ""
-        JerichoGreenFamilyL1.b4.BackgroundImage = Image.FromFile("images\jerichogreen\level1\4.gif")
+        JerichoGreenFamilyL1.b4.BackgroundImage = Image.FromFile("images/jerichogreen/level1/4.gif")
     End Sub 'first level puzzle random
     Sub jg1fnLev1()
         ' Text holds the tile number as a string, so the match is against "1", "2" and "3".

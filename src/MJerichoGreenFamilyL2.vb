@@ -9,7 +9,7 @@ Module MJerichoGreenFamilyL2
             bt2.BackgroundImage = bt1.BackgroundImage 
             bt1.Text = ""
             ' 9.gif is the blank tile picture for the 3x3 board.
-            bt1.BackgroundImage = Image.FromFile("images\jerichogreen\Level2\9.gif")
+            bt1.BackgroundImage = Image.FromFile("images/jerichogreen/Level2/9.gif")
         End If
     End Sub 'second game 1st level cases AgainL1 
     ''' <summary>
@@ -46,23 +46,23 @@ Module MJerichoGreenFamilyL2
             End If
         Loop
         JerichoGreenFamilyL2.b1.Text = abc(1)
-        JerichoGreenFamilyL2.b1.BackgroundImage = Image.FromFile("images\jerichogreen\Level2\" & abc(1) & ".gif")
+        JerichoGreenFamilyL2.b1.BackgroundImage = Image.FromFile("images/jerichogreen/Level2/" & abc(1) & ".gif")
         JerichoGreenFamilyL2.b2.Text = abc(2)
-        JerichoGreenFamilyL2.b2.BackgroundImage = Image.FromFile("images\jerichogreen\Level2\" & abc(2) & ".gif")
+        JerichoGreenFamilyL2.b2.BackgroundImage = Image.FromFile("images/jerichogreen/Level2/" & abc(2) & ".gif")
         JerichoGreenFamilyL2.b3.Text = abc(3)
-        JerichoGreenFamilyL2.b3.BackgroundImage = Image.FromFile("images\jerichogreen\Level2\" & abc(3) & ".gif")
+        JerichoGreenFamilyL2.b3.BackgroundImage = Image.FromFile("images/jerichogreen/Level2/" & abc(3) & ".gif")
         JerichoGreenFamilyL2.b4.Text = abc(4)
-        JerichoGreenFamilyL2.b4.BackgroundImage = Image.FromFile("images\jerichogreen\Level2\" & abc(4) & ".gif")
+        JerichoGreenFamilyL2.b4.BackgroundImage = Image.FromFile("images/jerichogreen/Level2/" & abc(4) & ".gif")
         JerichoGreenFamilyL2.b5.Text = abc(5)
-        JerichoGreenFamilyL2.b5.BackgroundImage = Image.FromFile("images\jerichogreen\Level2\" & abc(5) & ".gif")
+        JerichoGreenFamilyL2.b5.BackgroundImage = Image.FromFile("images/jerichogreen/Level2/" & abc(5) & ".gif")
         JerichoGreenFamilyL2.b6.Text = abc(6)
-        JerichoGreenFamilyL2.b6.BackgroundImage = Image.FromFile("images\jerichogreen\Level2\" & abc(6) & ".gif")
+        JerichoGreenFamilyL2.b6.BackgroundImage = Image.FromFile("images/jerichogreen/Level2/" & abc(6) & ".gif")
         JerichoGreenFamilyL2.b7.Text = abc(7)
-        JerichoGreenFamilyL2.b7.BackgroundImage = Image.FromFile("images\jerichogreen\Level2\" & abc(7) & ".gif")
+        JerichoGreenFamilyL2.b7.BackgroundImage = Image.FromFile("images/jerichogreen/Level2/" & abc(7) & ".gif")
         JerichoGreenFamilyL2.b8.Text = abc(8)
-        JerichoGreenFamilyL2.b8.BackgroundImage = Image.FromFile("images\jerichogreen\Level2\" & abc(8) & ".gif")
+        JerichoGreenFamilyL2.b8.BackgroundImage = Image.FromFile("images/jerichogreen/Level2/" & abc(8) & ".gif")
         JerichoGreenFamilyL2.b9.Text = ""
-        JerichoGreenFamilyL2.b9.BackgroundImage = Image.FromFile("images\jerichogreen\Level2\9.gif")
+        JerichoGreenFamilyL2.b9.BackgroundImage = Image.FromFile("images/jerichogreen/Level2/9.gif")
     End Sub 'second game 1st level random again
     Sub fnLev1()
         ' Solved means 1 to 8 in reading order with the blank in b9.

@@ -9,7 +9,7 @@ Module MJerichoMainL1
             bt2.Text = bt1.Text
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
-            bt1.BackgroundImage = Image.FromFile("images\jerichomain\level1\4.gif")
+            bt1.BackgroundImage = Image.FromFile("images/jerichomain/level1/4.gif")
         End If
     End Sub
 
@@ -41,13 +41,13 @@ Module MJerichoMainL1
             End If
         Loop
         JerichoMainL1.b1.Text = n(1)
-        JerichoMainL1.b1.BackgroundImage = Image.FromFile("images\jerichomain\level1\" & n(1) & ".gif")
+        JerichoMainL1.b1.BackgroundImage = Image.FromFile("images/jerichomain/level1/" & n(1) & ".gif")
         JerichoMainL1.b2.Text = n(2)
-        JerichoMainL1.b2.BackgroundImage = Image.FromFile("images\jerichomain\level1\" & n(2) & ".gif")
+        JerichoMainL1.b2.BackgroundImage = Image.FromFile("images/jerichomain/level1/" & n(2) & ".gif")
         JerichoMainL1.b3.Text = n(3)
-        JerichoMainL1.b3.BackgroundImage = Image.FromFile("images\jerichomain\level1\" & n(3) & ".gif")
+        JerichoMainL1.b3.BackgroundImage = Image.FromFile("images/jerichomain/level1/" & n(3) & ".gif")
         JerichoMainL1.b4.Text = ""
-        JerichoMainL1.b4.BackgroundImage = Image.FromFile("images\jerichomain\level1\4.gif")
+        JerichoMainL1.b4.BackgroundImage = Image.FromFile("images/jerichomain/level1/4.gif")
 
     End Sub
     Sub jm1fnLev1() ' checks if you beat it

@@ -9,7 +9,7 @@ Module MJerichoMainL2
             bt2.Text = bt1.Text
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
-            bt1.BackgroundImage = Image.FromFile("images\jerichomain\Level2\9.gif")
+            bt1.BackgroundImage = Image.FromFile("images/jerichomain/Level2/9.gif")
         End If
     End Sub
 
@@ -44,23 +44,23 @@ Module MJerichoMainL2
         Loop
         ' The number is stored as text; the win check compares these strings.
         JerichoMainL2.b1.Text = n(1)
-        JerichoMainL2.b1.BackgroundImage = Image.FromFile("images\jerichomain\Level2\" & n(1) & ".gif")
+        JerichoMainL2.b1.BackgroundImage = Image.FromFile("images/jerichomain/Level2/" & n(1) & ".gif")
         JerichoMainL2.b2.Text = n(2)
-        JerichoMainL2.b2.BackgroundImage = Image.FromFile("images\jerichomain\Level2\" & n(2) & ".gif")
+        JerichoMainL2.b2.BackgroundImage = Image.FromFile("images/jerichomain/Level2/" & n(2) & ".gif")
         JerichoMainL2.b3.Text = n(3)
-        JerichoMainL2.b3.BackgroundImage = Image.FromFile("images\jerichomain\Level2\" & n(3) & ".gif")
+        JerichoMainL2.b3.BackgroundImage = Image.FromFile("images/jerichomain/Level2/" & n(3) & ".gif")
         JerichoMainL2.b4.Text = n(4)
-        JerichoMainL2.b4.BackgroundImage = Image.FromFile("images\jerichomain\Level2\" & n(4) & ".gif")
+        JerichoMainL2.b4.BackgroundImage = Image.FromFile("images/jerichomain/Level2/" & n(4) & ".gif")
         JerichoMainL2.b5.Text = n(5)
-        JerichoMainL2.b5.BackgroundImage = Image.FromFile("images\jerichomain\Level2\" & n(5) & ".gif")
+        JerichoMainL2.b5.BackgroundImage = Image.FromFile("images/jerichomain/Level2/" & n(5) & ".gif")
         JerichoMainL2.b6.Text = n(6)
-        JerichoMainL2.b6.BackgroundImage = Image.FromFile("images\jerichomain\Level2\" & n(6) & ".gif")
+        JerichoMainL2.b6.BackgroundImage = Image.FromFile("images/jerichomain/Level2/" & n(6) & ".gif")
         JerichoMainL2.b7.Text = n(7)
-        JerichoMainL2.b7.BackgroundImage = Image.FromFile("images\jerichomain\Level2\" & n(7) & ".gif")
+        JerichoMainL2.b7.BackgroundImage = Image.FromFile("images/jerichomain/Level2/" & n(7) & ".gif")
         JerichoMainL2.b8.Text = n(8)
-        JerichoMainL2.b8.BackgroundImage = Image.FromFile("images\jerichomain\Level2\" & n(8) & ".gif")
+        JerichoMainL2.b8.BackgroundImage = Image.FromFile("images/jerichomain/Level2/" & n(8) & ".gif")
         JerichoMainL2.b9.Text = ""
-        JerichoMainL2.b9.BackgroundImage = Image.FromFile("images\jerichomain\Level2\9.gif")
+        JerichoMainL2.b9.BackgroundImage = Image.FromFile("images/jerichomain/Level2/9.gif")
     End Sub
     Sub jmcfnLev1() ' checks if you beat it
         ' Solved only with 1 to 8 in b1 to b8 and b9 empty.

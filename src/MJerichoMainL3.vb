@@ -10,7 +10,7 @@ Module MjerichoMainL3
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
             ' The vacated button takes 16.gif, the same blank image jm3rLev2 gives b16.
-            bt1.BackgroundImage = Image.FromFile("images\jerichomain\Level3\16.gif")
+            bt1.BackgroundImage = Image.FromFile("images/jerichomain/Level3/16.gif")
         Else : End If
     End Sub
 
@@ -47,53 +47,53 @@ Module MjerichoMainL3
 
         ' Text and image come from the same number, so a tile's label matches its picture.
         JerichoMainL3.b1.Text = nums(1)
-        JerichoMainL3.b1.BackgroundImage = Image.FromFile("images\jerichomain\Level3\" & nums(1) & ".gif")
+        JerichoMainL3.b1.BackgroundImage = Image.FromFile("images/jerichomain/Level3/" & nums(1) & ".gif")
 
         JerichoMainL3.b2.Text = nums(2)
-        JerichoMainL3.b2.BackgroundImage = Image.FromFile("images\jerichomain\Level3\" & nums(2) & ".gif")
+        JerichoMainL3.b2.BackgroundImage = Image.FromFile("images/jerichomain/Level3/" & nums(2) & ".gif")
 
         JerichoMainL3.b3.Text = nums(3)
-        JerichoMainL3.b3.BackgroundImage = Image.FromFile("images\jerichomain\Level3\" & nums(3) & ".gif")
+        JerichoMainL3.b3.BackgroundImage = Image.FromFile("images/jerichomain/Level3/" & nums(3) & ".gif")
 
         JerichoMainL3.b4.Text = nums(4)
-        JerichoMainL3.b4.BackgroundImage = Image.FromFile("images\jerichomain\Level3\" & nums(4) & ".gif")
+        JerichoMainL3.b4.BackgroundImage = Image.FromFile("images/jerichomain/Level3/" & nums(4) & ".gif")
 
         JerichoMainL3.b5.Text = nums(5)
-        JerichoMainL3.b5.BackgroundImage = Image.FromFile("images\jerichomain\Level3\" & nums(5) & ".gif")
+        JerichoMainL3.b5.BackgroundImage = Image.FromFile("images/jerichomain/Level3/" & nums(5) & ".gif")
 
         JerichoMainL3.b6.Text = nums(6)
-        JerichoMainL3.b6.BackgroundImage = Image.FromFile("images\jerichomain\Level3\" & nums(6) & ".gif")
+        JerichoMainL3.b6.BackgroundImage = Image.FromFile("images/jerichomain/Level3/" & nums(6) & ".gif")
 
         JerichoMainL3.b7.Text = nums(7)
-        JerichoMainL3.b7.BackgroundImage = Image.FromFile("images\jerichomain\Level3\" & nums(7) & ".gif")
+        JerichoMainL3.b7.BackgroundImage = Image.FromFile("images/jerichomain/Level3/" & nums(7) & ".gif")
 
         JerichoMainL3.b8.Text = nums(8)
-        JerichoMainL3.b8.BackgroundImage = Image.FromFile("images\jerichomain\Level3\" & nums(8) & ".gif")
+        JerichoMainL3.b8.BackgroundImage = Image.FromFile("images/jerichomain/Level3/" & nums(8) & ".gif")
 
         JerichoMainL3.b9.Text = nums(9)
-        JerichoMainL3.b9.BackgroundImage = Image.FromFile("images\jerichomain\Level3\" & nums(9) & ".gif")
+        JerichoMainL3.b9.BackgroundImage = Image.FromFile("images/jerichomain/Level3/" & nums(9) & ".gif")
 
         JerichoMainL3.b10.Text = nums(10)
-        JerichoMainL3.b10.BackgroundImage = Image.FromFile("images\jerichomain\Level3\" & nums(10) & ".gif")
+        JerichoMainL3.b10.BackgroundImage = Image.FromFile("images/jerichomain/Level3/" & nums(10) & ".gif")
 
         JerichoMainL3.b11.Text = nums(11)
-        JerichoMainL3.b11.BackgroundImage = Image.FromFile("images\jerichomain\Level3\" & nums(11) & ".gif")
+        JerichoMainL3.b11.BackgroundImage = Image.FromFile("images/jerichomain/Level3/" & nums(11) & ".gif")
 
         JerichoMainL3.b12.Text = nums(12)
-        JerichoMainL3.b12.BackgroundImage = Image.FromFile("images\jerichomain\Level3\" & nums(12) & ".gif")
+        JerichoMainL3.b12.BackgroundImage = Image.FromFile("images/jerichomain/Level3/" & nums(12) & ".gif")
 
         JerichoMainL3.b13.Text = nums(13)
-        JerichoMainL3.b13.BackgroundImage = Image.FromFile("images\jerichomain\Level3\" & nums(13) & ".gif")
+        JerichoMainL3.b13.BackgroundImage = Image.FromFile("images/jerichomain/Level3/" & nums(13) & ".gif")
 
         JerichoMainL3.b14.Text = nums(14)
-        JerichoMainL3.b14.BackgroundImage = Image.FromFile("images\jerichomain\Level3\" & nums(14) & ".gif")
+        JerichoMainL3.b14.BackgroundImage = Image.FromFile("images/jerichomain/Level3/" & nums(14) & ".gif")
 
         JerichoMainL3.b15.Text = nums(15)
-        JerichoMainL3.b15.BackgroundImage = Image.FromFile("images\jerichomain\Level3\" & nums(15) & ".gif")
+        JerichoMainL3.b15.BackgroundImage = Image.FromFile("images/jerichomain/Level3/" & nums(15) & ".gif")
 
         ' b16 always starts as the blank.
         JerichoMainL3.b16.Text = ""
-        JerichoMainL3.b16.BackgroundImage = Image.FromFile("images\jerichomain\Level3\16.gif")
+        JerichoMainL3.b16.BackgroundImage = Image.FromFile("images/jerichomain/Level3/16.gif")
     End Sub
 
     ''' <summary>

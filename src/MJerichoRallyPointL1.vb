@@ -8,7 +8,7 @@ Module MJerichoRallyPointL1
             bt2.Text = bt1.Text
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
-            bt1.BackgroundImage = Image.FromFile("images\jerichorallypoint\level1\4.gif")
+            bt1.BackgroundImage = Image.FromFile("images/jerichorallypoint/level1/4.gif")
         Else : End If
     End Sub
 
@@ -42,16 +42,16 @@ Module MJerichoRallyPointL1
         End While
 
         JerichoRallyPointL1.b1.Text = nums(1)
-        JerichoRallyPointL1.b1.BackgroundImage = Image.FromFile("images\jerichorallypoint\level1\" & nums(1) & ".gif")
+        JerichoRallyPointL1.b1.BackgroundImage = Image.FromFile("images/jerichorallypoint/level1/" & nums(1) & ".gif")
 
         JerichoRallyPointL1.b2.Text = nums(2)
-        JerichoRallyPointL1.b2.BackgroundImage = Image.FromFile("images\jerichorallypoint\level1\" & nums(2) & ".gif")
+        JerichoRallyPointL1.b2.BackgroundImage = Image.FromFile("images/jerichorallypoint/level1/" & nums(2) & ".gif")
 
         JerichoRallyPointL1.b3.Text = nums(3)
-        JerichoRallyPointL1.b3.BackgroundImage = Image.FromFile("images\jerichorallypoint\level1\" & nums(3) & ".gif")
+        JerichoRallyPointL1.b3.BackgroundImage = Image.FromFile("images/jerichorallypoint/level1/" & nums(3) & ".gif")
 
         JerichoRallyPointL1.b4.Text = ""
-        JerichoRallyPointL1.b4.BackgroundImage = Image.FromFile("images\jerichorallypoint\level1\4.gif")
+        JerichoRallyPointL1.b4.BackgroundImage = Image.FromFile("images/jerichorallypoint/level1/4.gif")
     End Sub
 
     ''' <summary>

@@ -9,7 +9,7 @@ Module MJerichoRallyPointL2
             bt2.Text = bt1.Text
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
-            bt1.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level2\9.gif")
+            bt1.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level2/9.gif")
         Else : End If
     End Sub
 
@@ -43,32 +43,32 @@ Module MJerichoRallyPointL2
         End While
 
         JerichoRallyPointL2.b1.Text = nums(1)
-        JerichoRallyPointL2.b1.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level2\" & nums(1) & ".gif")
+        JerichoRallyPointL2.b1.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level2/" & nums(1) & ".gif")
 
         JerichoRallyPointL2.b2.Text = nums(2)
-        JerichoRallyPointL2.b2.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level2\" & nums(2) & ".gif")
+        JerichoRallyPointL2.b2.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level2/" & nums(2) & ".gif")
 
         JerichoRallyPointL2.b3.Text = nums(3)
-        JerichoRallyPointL2.b3.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level2\" & nums(3) & ".gif")
+        JerichoRallyPointL2.b3.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level2/" & nums(3) & ".gif")
 
         JerichoRallyPointL2.b4.Text = nums(4)
-        JerichoRallyPointL2.b4.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level2\" & nums(4) & ".gif")
+        JerichoRallyPointL2.b4.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level2/" & nums(4) & ".gif")
 
         JerichoRallyPointL2.b5.Text = nums(5)
-        JerichoRallyPointL2.b5.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level2\" & nums(5) & ".gif")
+        JerichoRallyPointL2.b5.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level2/" & nums(5) & ".gif")
 
         JerichoRallyPointL2.b6.Text = nums(6)
-        JerichoRallyPointL2.b6.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level2\" & nums(6) & ".gif")
+        JerichoRallyPointL2.b6.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level2/" & nums(6) & ".gif")
 
         JerichoRallyPointL2.b7.Text = nums(7)
-        JerichoRallyPointL2.b7.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level2\" & nums(7) & ".gif")
+        JerichoRallyPointL2.b7.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level2/" & nums(7) & ".gif")
 
         JerichoRallyPointL2.b8.Text = nums(8)
-        JerichoRallyPointL2.b8.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level2\" & nums(8) & ".gif")
+        JerichoRallyPointL2.b8.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level2/" & nums(8) & ".gif")
 
         ' b9 always starts blank, the position the win check expects to be empty.
         JerichoRallyPointL2.b9.Text = ""
-        JerichoRallyPointL2.b9.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level2\9.gif")
+        JerichoRallyPointL2.b9.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level2/9.gif")
     End Sub
 
     ''' <summary>

@@ -9,7 +9,7 @@ Module MjerichoActors1L3
             bt2.Text = bt1.Text
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
-            bt1.BackgroundImage = Image.FromFile("images\jerichoactors1\Level3\16.gif")
+            bt1.BackgroundImage = Image.FromFile("images/jerichoactors1/Level3/16.gif")
         End If
     End Sub
 
@@ -40,39 +40,39 @@ Module MjerichoActors1L3
         End While
         ' Integer values become Text such as "12", which the win check compares as strings.
         JerichoActors1L3.b1.Text = num(1)
-        JerichoActors1L3.b1.BackgroundImage = Image.FromFile("images\jerichoactors1\Level3\" & num(1) & ".gif")
+        JerichoActors1L3.b1.BackgroundImage = Image.FromFile("images/jerichoactors1/Level3/" & num(1) & ".gif")
         JerichoActors1L3.b2.Text = num(2)
-        JerichoActors1L3.b2.BackgroundImage = Image.FromFile("images\jerichoactors1\Level3\" & num(2) & ".gif")
+        JerichoActors1L3.b2.BackgroundImage = Image.FromFile("images/jerichoactors1/Level3/" & num(2) & ".gif")
         JerichoActors1L3.b3.Text = num(3)
-        JerichoActors1L3.b3.BackgroundImage = Image.FromFile("images\jerichoactors1\Level3\" & num(3) & ".gif")
+        JerichoActors1L3.b3.BackgroundImage = Image.FromFile("images/jerichoactors1/Level3/" & num(3) & ".gif")
         JerichoActors1L3.b4.Text = num(4)
-        JerichoActors1L3.b4.BackgroundImage = Image.FromFile("images\jerichoactors1\Level3\" & num(4) & ".gif")
+        JerichoActors1L3.b4.BackgroundImage = Image.FromFile("images/jerichoactors1/Level3/" & num(4) & ".gif")
         JerichoActors1L3.b5.Text = num(5)
-        JerichoActors1L3.b5.BackgroundImage = Image.FromFile("images\jerichoactors1\Level3\" & num(5) & ".gif")
+        JerichoActors1L3.b5.BackgroundImage = Image.FromFile("images/jerichoactors1/Level3/" & num(5) & ".gif")
         JerichoActors1L3.b6.Text = num(6)
-        JerichoActors1L3.b6.BackgroundImage = Image.FromFile("images\jerichoactors1\Level3\" & num(6) & ".gif")
+        JerichoActors1L3.b6.BackgroundImage = Image.FromFile("images/jerichoactors1/Level3/" & num(6) & ".gif")
         JerichoActors1L3.b7.Text = num(7)
-        JerichoActors1L3.b7.BackgroundImage = Image.FromFile("images\jerichoactors1\Level3\" & num(7) & ".gif")
+        JerichoActors1L3.b7.BackgroundImage = Image.FromFile("images/jerichoactors1/Level3/" & num(7) & ".gif")
         JerichoActors1L3.b8.Text = num(8)
-        JerichoActors1L3.b8.BackgroundImage = Image.FromFile("images\jerichoactors1\Level3\" & num(8) & ".gif")
+        JerichoActors1L3.b8.BackgroundImage = Image.FromFile("images/jerichoactors1/Level3/" & num(8) & ".gif")
         JerichoActors1L3.b9.Text = num(9)
-        JerichoActors1L3.b9.BackgroundImage = Image.FromFile("images\jerichoactors1\Level3\" & num(9) & ".gif")
+        JerichoActors1L3.b9.BackgroundImage = Image.FromFile("images/jerichoactors1/Level3/" & num(9) & ".gif")
         JerichoActors1L3.b10.Text = num(10)
-        JerichoActors1L3.b10.BackgroundImage = Image.FromFile("images\jerichoactors1\Level3\" & num(10) & ".gif")
+        JerichoActors1L3.b10.BackgroundImage = Image.FromFile("images/jerichoactors1/Level3/" & num(10) & ".gif")
         JerichoActors1L3.b11.Text = num(11)
-        JerichoActors1L3.b11.BackgroundImage = Image.FromFile("images\jerichoactors1\Level3\" & num(11) & ".gif")
+        JerichoActors1L3.b11.BackgroundImage = Image.FromFile("images/jerichoactors1/Level3/" & num(11) & ".gif")
         JerichoActors1L3.b12.Text = num(12)
-        JerichoActors1L3.b12.BackgroundImage = Image.FromFile("images\jerichoactors1\Level3\" & num(12) & ".gif")
+        JerichoActors1L3.b12.BackgroundImage = Image.FromFile("images/jerichoactors1/Level3/" & num(12) & ".gif")
         JerichoActors1L3.b13.Text = num(13)
-        JerichoActors1L3.b13.BackgroundImage = Image.FromFile("images\jerichoactors1\Level3\" & num(13) & ".gif")
+        JerichoActors1L3.b13.BackgroundImage = Image.FromFile("images/jerichoactors1/Level3/" & num(13) & ".gif")
         JerichoActors1L3.b14.Text = num(14)
-        JerichoActors1L3.b14.BackgroundImage = Image.FromFile("images\jerichoactors1\Level3\" & num(14) & ".gif")
+        JerichoActors1L3.b14.BackgroundImage = Image.FromFile("images/jerichoactors1/Level3/" & num(14) & ".gif")
         JerichoActors1L3.b15.Text = num(15)
-        JerichoActors1L3.b15.BackgroundImage = Image.FromFile("images\jerichoactors1\Level3\" & num(15) & ".gif")
+        JerichoActors1L3.b15.BackgroundImage = Image.FromFile("images/jerichoactors1/Level3/" & num(15) & ".gif")
         ' The empty slot always starts at b16. Its picture is the blank 16.gif, which the move
         ' routine also uses.
         JerichoActors1L3.b16.Text = ""
-        JerichoActors1L3.b16.BackgroundImage = Image.FromFile("images\jerichoactors1\Level3\16.gif")
+        JerichoActors1L3.b16.BackgroundImage = Image.FromFile("images/jerichoactors1/Level3/16.gif")
     End Sub
 
     Sub ja13fnLev2()

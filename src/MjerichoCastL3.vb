@@ -9,7 +9,7 @@ Module MjerichoCastL3
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
             ' 16.gif is the blank cell picture on the 4x4 board.
-            bt1.BackgroundImage = Image.FromFile("images\jerichocast\Level3\16.gif")
+            bt1.BackgroundImage = Image.FromFile("images/jerichocast/Level3/16.gif")
         End If
     End Sub 'third level first puzzle game blocks
     ''' <summary>
@@ -49,37 +49,37 @@ Module MjerichoCastL3
         ' The Integer converts implicitly to Text, so 12 becomes "12", which the solution check
         ' compares as a string.
         JerichoCastL3.b1.Text = LevelarraySizeOne(1)
-        JerichoCastL3.b1.BackgroundImage = Image.FromFile("images\jerichocast\Level3\" & LevelarraySizeOne(1) & ".gif")
+        JerichoCastL3.b1.BackgroundImage = Image.FromFile("images/jerichocast/Level3/" & LevelarraySizeOne(1) & ".gif")
         JerichoCastL3.b2.Text = LevelarraySizeOne(2)
-        JerichoCastL3.b2.BackgroundImage = Image.FromFile("images\jerichocast\Level3\" & LevelarraySizeOne(2) & ".gif")
+        JerichoCastL3.b2.BackgroundImage = Image.FromFile("images/jerichocast/Level3/" & LevelarraySizeOne(2) & ".gif")
         JerichoCastL3.b3.Text = LevelarraySizeOne(3)
-        JerichoCastL3.b3.BackgroundImage = Image.FromFile("images\jerichocast\Level3\" & LevelarraySizeOne(3) & ".gif")
+        JerichoCastL3.b3.BackgroundImage = Image.FromFile("images/jerichocast/Level3/" & LevelarraySizeOne(3) & ".gif")
         JerichoCastL3.b4.Text = LevelarraySizeOne(4)
-        JerichoCastL3.b4.BackgroundImage = Image.FromFile("images\jerichocast\Level3\" & LevelarraySizeOne(4) & ".gif")
+        JerichoCastL3.b4.BackgroundImage = Image.FromFile("images/jerichocast/Level3/" & LevelarraySizeOne(4) & ".gif")
         JerichoCastL3.b5.Text = LevelarraySizeOne(5)
-        JerichoCastL3.b5.BackgroundImage = Image.FromFile("images\jerichocast\Level3\" & LevelarraySizeOne(5) & ".gif")
+        JerichoCastL3.b5.BackgroundImage = Image.FromFile("images/jerichocast/Level3/" & LevelarraySizeOne(5) & ".gif")
         JerichoCastL3.b6.Text = LevelarraySizeOne(6)
-        JerichoCastL3.b6.BackgroundImage = Image.FromFile("images\jerichocast\Level3\" & LevelarraySizeOne(6) & ".gif")
+        JerichoCastL3.b6.BackgroundImage = Image.FromFile("images/jerichocast/Level3/" & LevelarraySizeOne(6) & ".gif")
         JerichoCastL3.b7.Text = LevelarraySizeOne(7)
-        JerichoCastL3.b7.BackgroundImage = Image.FromFile("images\jerichocast\Level3\" & LevelarraySizeOne(7) & ".gif")
+        JerichoCastL3.b7.BackgroundImage = Image.FromFile("images/jerichocast/Level3/" & LevelarraySizeOne(7) & ".gif")
         JerichoCastL3.b8.Text = LevelarraySizeOne(8)
-        JerichoCastL3.b8.BackgroundImage = Image.FromFile("images\jerichocast\Level3\" & LevelarraySizeOne(8) & ".gif")
+        JerichoCastL3.b8.BackgroundImage = Image.FromFile("images/jerichocast/Level3/" & LevelarraySizeOne(8) & ".gif")
         JerichoCastL3.b9.Text = LevelarraySizeOne(9)
-        JerichoCastL3.b9.BackgroundImage = Image.FromFile("images\jerichocast\Level3\" & LevelarraySizeOne(9) & ".gif")
+        JerichoCastL3.b9.BackgroundImage = Image.FromFile("images/jerichocast/Level3/" & LevelarraySizeOne(9) & ".gif")
         JerichoCastL3.b10.Text = LevelarraySizeOne(10)
-        JerichoCastL3.b10.BackgroundImage = Image.FromFile("images\jerichocast\Level3\" & LevelarraySizeOne(10) & ".gif")
+        JerichoCastL3.b10.BackgroundImage = Image.FromFile("images/jerichocast/Level3/" & LevelarraySizeOne(10) & ".gif")
         JerichoCastL3.b11.Text = LevelarraySizeOne(11)
-        JerichoCastL3.b11.BackgroundImage = Image.FromFile("images\jerichocast\Level3\" & LevelarraySizeOne(11) & ".gif")
+        JerichoCastL3.b11.BackgroundImage = Image.FromFile("images/jerichocast/Level3/" & LevelarraySizeOne(11) & ".gif")
         JerichoCastL3.b12.Text = LevelarraySizeOne(12)
-        JerichoCastL3.b12.BackgroundImage = Image.FromFile("images\jerichocast\Level3\" & LevelarraySizeOne(12) & ".gif")
+        JerichoCastL3.b12.BackgroundImage = Image.FromFile("images/jerichocast/Level3/" & LevelarraySizeOne(12) & ".gif")
         JerichoCastL3.b13.Text = LevelarraySizeOne(13)
-        JerichoCastL3.b13.BackgroundImage = Image.FromFile("images\jerichocast\Level3\" & LevelarraySizeOne(13) & ".gif")
+        JerichoCastL3.b13.BackgroundImage = Image.FromFile("images/jerichocast/Level3/" & LevelarraySizeOne(13) & ".gif")
         JerichoCastL3.b14.Text = LevelarraySizeOne(14)
-        JerichoCastL3.b14.BackgroundImage = Image.FromFile("images\jerichocast\Level3\" & LevelarraySizeOne(14) & ".gif")
+        JerichoCastL3.b14.BackgroundImage = Image.FromFile("images/jerichocast/Level3/" & LevelarraySizeOne(14) & ".gif")
         JerichoCastL3.b15.Text = LevelarraySizeOne(15)
-        JerichoCastL3.b15.BackgroundImage = Image.FromFile("images\jerichocast\Level3\" & LevelarraySizeOne(15) & ".gif")
+        JerichoCastL3.b15.BackgroundImage = Image.FromFile("images/jerichocast/Level3/" & LevelarraySizeOne(15) & ".gif")
         JerichoCastL3.b16.Text = ""
-        JerichoCastL3.b16.BackgroundImage = Image.FromFile("images\jerichocast\Level3\16.gif")
+        JerichoCastL3.b16.BackgroundImage = Image.FromFile("images/jerichocast/Level3/16.gif")
     End Sub 'third level one puzzle random numbers
     Sub jc3fnLev2()
         ' And does not short-circuit, so every button is read. A win needs "1" to "15" in order

@@ -9,7 +9,7 @@ Module MjerichoGreenFamilyL3
             bt2.Text = bt1.Text
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
-            bt1.BackgroundImage = Image.FromFile("images\jerichogreen\Level3\16.gif")
+            bt1.BackgroundImage = Image.FromFile("images/jerichogreen/Level3/16.gif")
         End If
     End Sub
 
@@ -50,37 +50,37 @@ Module MjerichoGreenFamilyL3
         ' Text gets the number as a string such as "7"; the win check compares these strings, not
         ' the images.
         JerichoGreenFamilyL3.b1.Text = n(1)
-        JerichoGreenFamilyL3.b1.BackgroundImage = Image.FromFile("images\jerichogreen\Level3\" & n(1) & ".gif")
+        JerichoGreenFamilyL3.b1.BackgroundImage = Image.FromFile("images/jerichogreen/Level3/" & n(1) & ".gif")
         JerichoGreenFamilyL3.b2.Text = n(2)
-        JerichoGreenFamilyL3.b2.BackgroundImage = Image.FromFile("images\jerichogreen\Level3\" & n(2) & ".gif")
+        JerichoGreenFamilyL3.b2.BackgroundImage = Image.FromFile("images/jerichogreen/Level3/" & n(2) & ".gif")
         JerichoGreenFamilyL3.b3.Text = n(3)
-        JerichoGreenFamilyL3.b3.BackgroundImage = Image.FromFile("images\jerichogreen\Level3\" & n(3) & ".gif")
+        JerichoGreenFamilyL3.b3.BackgroundImage = Image.FromFile("images/jerichogreen/Level3/" & n(3) & ".gif")
         JerichoGreenFamilyL3.b4.Text = n(4)
-        JerichoGreenFamilyL3.b4.BackgroundImage = Image.FromFile("images\jerichogreen\Level3\" & n(4) & ".gif")
+        JerichoGreenFamilyL3.b4.BackgroundImage = Image.FromFile("images/jerichogreen/Level3/" & n(4) & ".gif")
         JerichoGreenFamilyL3.b5.Text = n(5)
-        JerichoGreenFamilyL3.b5.BackgroundImage = Image.FromFile("images\jerichogreen\Level3\" & n(5) & ".gif")
+        JerichoGreenFamilyL3.b5.BackgroundImage = Image.FromFile("images/jerichogreen/Level3/" & n(5) & ".gif")
         JerichoGreenFamilyL3.b6.Text = n(6)
-        JerichoGreenFamilyL3.b6.BackgroundImage = Image.FromFile("images\jerichogreen\Level3\" & n(6) & ".gif")
+        JerichoGreenFamilyL3.b6.BackgroundImage = Image.FromFile("images/jerichogreen/Level3/" & n(6) & ".gif")
         JerichoGreenFamilyL3.b7.Text = n(7)
-        JerichoGreenFamilyL3.b7.BackgroundImage = Image.FromFile("images\jerichogreen\Level3\" & n(7) & ".gif")
+        JerichoGreenFamilyL3.b7.BackgroundImage = Image.FromFile("images/jerichogreen/Level3/" & n(7) & ".gif")
         JerichoGreenFamilyL3.b8.Text = n(8)
-        JerichoGreenFamilyL3.b8.BackgroundImage = Image.FromFile("images\jerichogreen\Level3\" & n(8) & ".gif")
+        JerichoGreenFamilyL3.b8.BackgroundImage = Image.FromFile("images/jerichogreen/Level3/" & n(8) & ".gif")
         JerichoGreenFamilyL3.b9.Text = n(9)
-        JerichoGreenFamilyL3.b9.BackgroundImage = Image.FromFile("images\jerichogreen\Level3\" & n(9) & ".gif")
+        JerichoGreenFamilyL3.b9.BackgroundImage = Image.FromFile("images/jerichogreen/Level3/" & n(9) & ".gif")
         JerichoGreenFamilyL3.b10.Text = n(10)
-        JerichoGreenFamilyL3.b10.BackgroundImage = Image.FromFile("images\jerichogreen\Level3\" & n(10) & ".gif")
+        JerichoGreenFamilyL3.b10.BackgroundImage = Image.FromFile("images/jerichogreen/Level3/" & n(10) & ".gif")
         JerichoGreenFamilyL3.b11.Text = n(11)
-        JerichoGreenFamilyL3.b11.BackgroundImage = Image.FromFile("images\jerichogreen\Level3\" & n(11) & ".gif")
+        JerichoGreenFamilyL3.b11.BackgroundImage = Image.FromFile("images/jerichogreen/Level3/" & n(11) & ".gif")
         JerichoGreenFamilyL3.b12.Text = n(12)
-        JerichoGreenFamilyL3.b12.BackgroundImage = Image.FromFile("images\jerichogreen\Level3\" & n(12) & ".gif")
+        JerichoGreenFamilyL3.b12.BackgroundImage = Image.FromFile("images/jerichogreen/Level3/" & n(12) & ".gif")
         JerichoGreenFamilyL3.b13.Text = n(13)
-        JerichoGreenFamilyL3.b13.BackgroundImage = Image.FromFile("images\jerichogreen\Level3\" & n(13) & ".gif")
+        JerichoGreenFamilyL3.b13.BackgroundImage = Image.FromFile("images/jerichogreen/Level3/" & n(13) & ".gif")
         JerichoGreenFamilyL3.b14.Text = n(14)
-        JerichoGreenFamilyL3.b14.BackgroundImage = Image.FromFile("images\jerichogreen\Level3\" & n(14) & ".gif")
+        JerichoGreenFamilyL3.b14.BackgroundImage = Image.FromFile("images/jerichogreen/Level3/" & n(14) & ".gif")
         JerichoGreenFamilyL3.b15.Text = n(15)
-        JerichoGreenFamilyL3.b15.BackgroundImage = Image.FromFile("images\jerichogreen\Level3\" & n(15) & ".gif")
+        JerichoGreenFamilyL3.b15.BackgroundImage = Image.FromFile("images/jerichogreen/Level3/" & n(15) & ".gif")
         JerichoGreenFamilyL3.b16.Text = ""
-        JerichoGreenFamilyL3.b16.BackgroundImage = Image.FromFile("images\jerichogreen\Level3\16.gif")
+        JerichoGreenFamilyL3.b16.BackgroundImage = Image.FromFile("images/jerichogreen/Level3/16.gif")
 
 
     End Sub

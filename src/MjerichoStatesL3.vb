@@ -7,7 +7,7 @@ Module MjerichoStatesL3
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
             ' The moved-from button becomes the gap: empty text plus the blank 16.gif image.
-            bt1.BackgroundImage = Image.FromFile("images\jerichostates\Level3\16.gif")
+            bt1.BackgroundImage = Image.FromFile("images/jerichostates/Level3/16.gif")
         End If
     End Sub
     Public Sub js3rLev2()
@@ -46,53 +46,53 @@ Module MjerichoStatesL3
         ' The tile number is kept as text. The move and win checks compare it against "" and "1"
         ' to "15".
         JerichoStatesL3.b1.Text = RandNums(1)
-        JerichoStatesL3.b1.BackgroundImage = Image.FromFile("images\jerichostates\Level3\" & RandNums(1) & ".gif")
+        JerichoStatesL3.b1.BackgroundImage = Image.FromFile("images/jerichostates/Level3/" & RandNums(1) & ".gif")
 
         JerichoStatesL3.b2.Text = RandNums(2)
-        JerichoStatesL3.b2.BackgroundImage = Image.FromFile("images\jerichostates\Level3\" & RandNums(2) & ".gif")
+        JerichoStatesL3.b2.BackgroundImage = Image.FromFile("images/jerichostates/Level3/" & RandNums(2) & ".gif")
 
         JerichoStatesL3.b3.Text = RandNums(3)
-        JerichoStatesL3.b3.BackgroundImage = Image.FromFile("images\jerichostates\Level3\" & RandNums(3) & ".gif")
+        JerichoStatesL3.b3.BackgroundImage = Image.FromFile("images/jerichostates/Level3/" & RandNums(3) & ".gif")
 
         JerichoStatesL3.b4.Text = RandNums(4)
-        JerichoStatesL3.b4.BackgroundImage = Image.FromFile("images\jerichostates\Level3\" & RandNums(4) & ".gif")
+        JerichoStatesL3.b4.BackgroundImage = Image.FromFile("images/jerichostates/Level3/" & RandNums(4) & ".gif")
 
         JerichoStatesL3.b5.Text = RandNums(5)
-        JerichoStatesL3.b5.BackgroundImage = Image.FromFile("images\jerichostates\Level3\" & RandNums(5) & ".gif")
+        JerichoStatesL3.b5.BackgroundImage = Image.FromFile("images/jerichostates/Level3/" & RandNums(5) & ".gif")
 
         JerichoStatesL3.b6.Text = RandNums(6)
-        JerichoStatesL3.b6.BackgroundImage = Image.FromFile("images\jerichostates\Level3\" & RandNums(6) & ".gif")
+        JerichoStatesL3.b6.BackgroundImage = Image.FromFile("images/jerichostates/Level3/" & RandNums(6) & ".gif")
 
         JerichoStatesL3.b7.Text = RandNums(7)
-        JerichoStatesL3.b7.BackgroundImage = Image.FromFile("images\jerichostates\Level3\" & RandNums(7) & ".gif")
+        JerichoStatesL3.b7.BackgroundImage = Image.FromFile("images/jerichostates/Level3/" & RandNums(7) & ".gif")
 
         JerichoStatesL3.b8.Text = RandNums(8)
-        JerichoStatesL3.b8.BackgroundImage = Image.FromFile("images\jerichostates\Level3\" & RandNums(8) & ".gif")
+        JerichoStatesL3.b8.BackgroundImage = Image.FromFile("images/jerichostates/Level3/" & RandNums(8) & ".gif")
 
         JerichoStatesL3.b9.Text = RandNums(9)
-        JerichoStatesL3.b9.BackgroundImage = Image.FromFile("images\jerichostates\Level3\" & RandNums(9) & ".gif")
+        JerichoStatesL3.b9.BackgroundImage = Image.FromFile("images/jerichostates/Level3/" & RandNums(9) & ".gif")
 
         JerichoStatesL3.b10.Text = RandNums(10)
-        JerichoStatesL3.b10.BackgroundImage = Image.FromFile("images\jerichostates\Level3\" & RandNums(10) & ".gif")
+        JerichoStatesL3.b10.BackgroundImage = Image.FromFile("images/jerichostates/Level3/" & RandNums(10) & ".gif")
 
         JerichoStatesL3.b11.Text = RandNums(11)
-        JerichoStatesL3.b11.BackgroundImage = Image.FromFile("images\jerichostates\Level3\" & RandNums(11) & ".gif")
+        JerichoStatesL3.b11.BackgroundImage = Image.FromFile("images/jerichostates/Level3/" & RandNums(11) & ".gif")
 
         JerichoStatesL3.b12.Text = RandNums(12)
-        JerichoStatesL3.b12.BackgroundImage = Image.FromFile("images\jerichostates\Level3\" & RandNums(12) & ".gif")
+        JerichoStatesL3.b12.BackgroundImage = Image.FromFile("images/jerichostates/Level3/" & RandNums(12) & ".gif")
 
         JerichoStatesL3.b13.Text = RandNums(13)
-        JerichoStatesL3.b13.BackgroundImage = Image.FromFile("images\jerichostates\Level3\" & RandNums(13) & ".gif")
+        JerichoStatesL3.b13.BackgroundImage = Image.FromFile("images/jerichostates/Level3/" & RandNums(13) & ".gif")
 
         JerichoStatesL3.b14.Text = RandNums(14)
-        JerichoStatesL3.b14.BackgroundImage = Image.FromFile("images\jerichostates\Level3\" & RandNums(14) & ".gif")
+        JerichoStatesL3.b14.BackgroundImage = Image.FromFile("images/jerichostates/Level3/" & RandNums(14) & ".gif")
 
         JerichoStatesL3.b15.Text = RandNums(15)
-        JerichoStatesL3.b15.BackgroundImage = Image.FromFile("images\jerichostates\Level3\" & RandNums(15) & ".gif")
+        JerichoStatesL3.b15.BackgroundImage = Image.FromFile("images/jerichostates/Level3/" & RandNums(15) & ".gif")
 
         ' The gap always starts at b16.
         JerichoStatesL3.b16.Text = ""
-        JerichoStatesL3.b16.BackgroundImage = Image.FromFile("images\jerichostates\Level3\16.gif")
+        JerichoStatesL3.b16.BackgroundImage = Image.FromFile("images/jerichostates/Level3/16.gif")
         '=================================================================================
     End Sub
     Public Sub js3fnLev2()

@@ -12,7 +12,7 @@ Module MjerichoRallyPointL3
             bt1.Text = ""
             ' bt1 becomes the empty slot and gets the same picture the shuffle gives the empty
             ' slot.
-            bt1.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level3\16.gif")
+            bt1.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level3/16.gif")
         End If
 
     End Sub
@@ -49,38 +49,38 @@ Module MjerichoRallyPointL3
         ' Each button's Text and picture come from the same number; the solved check compares
         ' these Texts as strings.
         JerichoRallyPointL3.b1.Text = n(1)
-        JerichoRallyPointL3.b1.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level3\" & n(1) & ".gif")
+        JerichoRallyPointL3.b1.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level3/" & n(1) & ".gif")
         JerichoRallyPointL3.b2.Text = n(2)
-        JerichoRallyPointL3.b2.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level3\" & n(2) & ".gif")
+        JerichoRallyPointL3.b2.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level3/" & n(2) & ".gif")
         JerichoRallyPointL3.b3.Text = n(3)
-        JerichoRallyPointL3.b3.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level3\" & n(3) & ".gif")
+        JerichoRallyPointL3.b3.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level3/" & n(3) & ".gif")
         JerichoRallyPointL3.b4.Text = n(4)
-        JerichoRallyPointL3.b4.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level3\" & n(4) & ".gif")
+        JerichoRallyPointL3.b4.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level3/" & n(4) & ".gif")
         JerichoRallyPointL3.b5.Text = n(5)
-        JerichoRallyPointL3.b5.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level3\" & n(5) & ".gif")
+        JerichoRallyPointL3.b5.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level3/" & n(5) & ".gif")
         JerichoRallyPointL3.b6.Text = n(6)
-        JerichoRallyPointL3.b6.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level3\" & n(6) & ".gif")
+        JerichoRallyPointL3.b6.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level3/" & n(6) & ".gif")
         JerichoRallyPointL3.b7.Text = n(7)
-        JerichoRallyPointL3.b7.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level3\" & n(7) & ".gif")
+        JerichoRallyPointL3.b7.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level3/" & n(7) & ".gif")
         JerichoRallyPointL3.b8.Text = n(8)
-        JerichoRallyPointL3.b8.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level3\" & n(8) & ".gif")
+        JerichoRallyPointL3.b8.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level3/" & n(8) & ".gif")
         JerichoRallyPointL3.b9.Text = n(9)
-        JerichoRallyPointL3.b9.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level3\" & n(9) & ".gif")
+        JerichoRallyPointL3.b9.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level3/" & n(9) & ".gif")
         JerichoRallyPointL3.b10.Text = n(10)
-        JerichoRallyPointL3.b10.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level3\" & n(10) & ".gif")
+        JerichoRallyPointL3.b10.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level3/" & n(10) & ".gif")
         JerichoRallyPointL3.b11.Text = n(11)
-        JerichoRallyPointL3.b11.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level3\" & n(11) & ".gif")
+        JerichoRallyPointL3.b11.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level3/" & n(11) & ".gif")
         JerichoRallyPointL3.b12.Text = n(12)
-        JerichoRallyPointL3.b12.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level3\" & n(12) & ".gif")
+        JerichoRallyPointL3.b12.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level3/" & n(12) & ".gif")
         JerichoRallyPointL3.b13.Text = n(13)
-        JerichoRallyPointL3.b13.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level3\" & n(13) & ".gif")
+        JerichoRallyPointL3.b13.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level3/" & n(13) & ".gif")
         JerichoRallyPointL3.b14.Text = n(14)
-        JerichoRallyPointL3.b14.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level3\" & n(14) & ".gif")
+        JerichoRallyPointL3.b14.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level3/" & n(14) & ".gif")
         JerichoRallyPointL3.b15.Text = n(15)
-        JerichoRallyPointL3.b15.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level3\" & n(15) & ".gif")
+        JerichoRallyPointL3.b15.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level3/" & n(15) & ".gif")
         ' The last button always starts as the empty slot.
         JerichoRallyPointL3.b16.Text = ""
-        JerichoRallyPointL3.b16.BackgroundImage = Image.FromFile("images\jerichorallypoint\Level3\16.gif")
+        JerichoRallyPointL3.b16.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level3/16.gif")
     End Sub
     Sub jrp3fnLev2()
         ' Solved only when the buttons read 1 to 15 in order and the empty slot is last.

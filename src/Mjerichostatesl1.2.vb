@@ -9,7 +9,7 @@ Module MJerichoStatesL1
             bt2.Text = bt1.Text
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
-            bt1.BackgroundImage = Image.FromFile("images\jerichostates\level1\4.gif")
+            bt1.BackgroundImage = Image.FromFile("images/jerichostates/level1/4.gif")
         End If
     End Sub
     Sub js1rLev1()
@@ -38,14 +38,14 @@ Module MJerichoStatesL1
             End If
         End While
         JerichoStatesL1.b1.Text = n(1)
-        JerichoStatesL1.b1.BackgroundImage = Image.FromFile("images\jerichostates\level1\" & n(1) & ".gif")
+        JerichoStatesL1.b1.BackgroundImage = Image.FromFile("images/jerichostates/level1/" & n(1) & ".gif")
         JerichoStatesL1.b2.Text = n(2)
-        JerichoStatesL1.b2.BackgroundImage = Image.FromFile("images\jerichostates\level1\" & n(2) & ".gif")
+        JerichoStatesL1.b2.BackgroundImage = Image.FromFile("images/jerichostates/level1/" & n(2) & ".gif")
         JerichoStatesL1.b3.Text = n(3)
-        JerichoStatesL1.b3.BackgroundImage = Image.FromFile("images\jerichostates\level1\" & n(3) & ".gif")
+        JerichoStatesL1.b3.BackgroundImage = Image.FromFile("images/jerichostates/level1/" & n(3) & ".gif")
         ' The fourth button always starts empty.
         JerichoStatesL1.b4.Text = ""
-        JerichoStatesL1.b4.BackgroundImage = Image.FromFile("images\jerichostates\level1\4.gif")
+        JerichoStatesL1.b4.BackgroundImage = Image.FromFile("images/jerichostates/level1/4.gif")
     End Sub
     Sub js1fnLev1()
         ' Solved only with 1, 2, 3 in order and the empty slot last; the form is then hidden and

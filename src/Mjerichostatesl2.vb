@@ -8,7 +8,7 @@ Module MJerichoStatesL2
             bt2.Text = bt1.Text
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
-            bt1.BackgroundImage = Image.FromFile("images\jerichostates\Level2\9.gif")
+            bt1.BackgroundImage = Image.FromFile("images/jerichostates/Level2/9.gif")
         End If
     End Sub
     Sub jscrLev1()
@@ -40,24 +40,24 @@ Module MJerichoStatesL2
         JerichoStatesL2.b1.Text = n(1)
         ' Image.FromFile resolves the path from the current directory and throws if the picture is
         ' missing.
-        JerichoStatesL2.b1.BackgroundImage = Image.FromFile("images\jerichostates\Level2\" & n(1) & ".gif")
+        JerichoStatesL2.b1.BackgroundImage = Image.FromFile("images/jerichostates/Level2/" & n(1) & ".gif")
         JerichoStatesL2.b2.Text = n(2)
-        JerichoStatesL2.b2.BackgroundImage = Image.FromFile("images\jerichostates\Level2\" & n(2) & ".gif")
+        JerichoStatesL2.b2.BackgroundImage = Image.FromFile("images/jerichostates/Level2/" & n(2) & ".gif")
         JerichoStatesL2.b3.Text = n(3)
-        JerichoStatesL2.b3.BackgroundImage = Image.FromFile("images\jerichostates\Level2\" & n(3) & ".gif")
+        JerichoStatesL2.b3.BackgroundImage = Image.FromFile("images/jerichostates/Level2/" & n(3) & ".gif")
         JerichoStatesL2.b4.Text = n(4)
-        JerichoStatesL2.b4.BackgroundImage = Image.FromFile("images\jerichostates\Level2\" & n(4) & ".gif")
+        JerichoStatesL2.b4.BackgroundImage = Image.FromFile("images/jerichostates/Level2/" & n(4) & ".gif")
         JerichoStatesL2.b5.Text = n(5)
-        JerichoStatesL2.b5.BackgroundImage = Image.FromFile("images\jerichostates\Level2\" & n(5) & ".gif")
+        JerichoStatesL2.b5.BackgroundImage = Image.FromFile("images/jerichostates/Level2/" & n(5) & ".gif")
         JerichoStatesL2.b6.Text = n(6)
-        JerichoStatesL2.b6.BackgroundImage = Image.FromFile("images\jerichostates\Level2\" & n(6) & ".gif")
+        JerichoStatesL2.b6.BackgroundImage = Image.FromFile("images/jerichostates/Level2/" & n(6) & ".gif")
         JerichoStatesL2.b7.Text = n(7)
-        JerichoStatesL2.b7.BackgroundImage = Image.FromFile("images\jerichostates\Level2\" & n(7) & ".gif")
+        JerichoStatesL2.b7.BackgroundImage = Image.FromFile("images/jerichostates/Level2/" & n(7) & ".gif")
         JerichoStatesL2.b8.Text = n(8)
-        JerichoStatesL2.b8.BackgroundImage = Image.FromFile("images\jerichostates\Level2\" & n(8) & ".gif")
+        JerichoStatesL2.b8.BackgroundImage = Image.FromFile("images/jerichostates/Level2/" & n(8) & ".gif")
         ' b9 always starts as the empty slot.
         JerichoStatesL2.b9.Text = ""
-        JerichoStatesL2.b9.BackgroundImage = Image.FromFile("images\jerichostates\Level2\9.gif")
+        JerichoStatesL2.b9.BackgroundImage = Image.FromFile("images/jerichostates/Level2/9.gif")
     End Sub
     Sub jscfnLev1()
         ' Texts are compared as strings, so they must read exactly "1" to "8" with b9 empty.
