@@ -242,7 +242,7 @@ Partial Class Frmmain
         'ComboBox4
         '
         Me.ComboBox4.FormattingEnabled = True
-        Me.ComboBox4.Items.AddRange(New Object() {"Skeet Urlich", "Brad Beyer", "Kenneth Mitchell", "Ashley Scott", "Gerald McRaney ", "Lennie James", "Michael Gaston", "Shoshannah Stern ", "Daniel Benzali ", "Emily Rose ", "D.B. Sweeney "})
+        Me.ComboBox4.Items.AddRange(New Object() {"Skeet Urlich", "Brad Beyer", "Kenneth Mitchell", "Ashley Scott", "Gerald McRaney ", "Lennie James", "Michael Gaston", "Shoshannah Stern ", "Daniel Benzali ", "Emily Rose ", "Esai Morales", "D.B. Sweeney "})
         Me.ComboBox4.Location = New System.Drawing.Point(241, 148)
         Me.ComboBox4.Name = "ComboBox4"
         Me.ComboBox4.Size = New System.Drawing.Size(121, 21)
