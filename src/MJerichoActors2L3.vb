@@ -31,11 +31,11 @@ Module MjerichoActors2L3
         ja3cpos = 1
         ja3cso(ja3cidx) = 1
 
-        Do Until ja3cpos > 16
+        Do Until ja3cpos > 15
             Randomize()
 
-            ' Rnd is in [0,1), so the result is 1 to 16; Rnd 0.5 gives Int(9.0) = 9.
-            ja3cnum = CInt(Int((16 * Rnd()) + 1))
+            ' Rnd is in [0,1), so the result is 1 to 15; Rnd 0.5 gives Int(8.5) = 8.
+            ja3cnum = CInt(Int((15 * Rnd()) + 1))
 
             ' ja3cso(ja3cpos) is still 0 at this point and draws are never below 1, so including
             ' it in the scan cannot match.
@@ -50,8 +50,8 @@ Module MjerichoActors2L3
             Next
 
             ' Duplicates are dropped and redrawn; ja3cpos advances only on a fresh value, so the
-            ' loop stops after 16 distinct numbers. Late slots need many draws: the last one
-            ' accepts only 1 draw in 16 on average.
+            ' loop stops after 15 distinct numbers. Late slots need many draws: the last one
+            ' accepts only 1 draw in 15 on average.
             If ja3ctest = True Then
                 ja3ctest = False
             Else

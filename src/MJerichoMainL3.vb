@@ -23,11 +23,11 @@ Module MjerichoMainL3
         i = 1
         nums(j) = 1
         ' Each slot keeps drawing until it gets a number not used in nums(1..i-1). This gives 1 to
-        ' 16 in random order without repeats.
-        While i <= 16
+        ' 15 in random order without repeats, one for each tile b1 to b15.
+        While i <= 15
             Randomize()
-            ' Int(16 * Rnd() + 1) is 1 to 16. For example, Rnd 0.99 gives Int(16.84) = 16.
-            r = Int((16 * Rnd()) + 1)
+            ' Int(15 * Rnd() + 1) is 1 to 15. For example, Rnd 0.99 gives Int(15.85) = 15.
+            r = Int((15 * Rnd()) + 1)
             ' nums(i) is still 0 when scanned, and r is never 0, so including it never rejects a
             ' draw.
             For j = 1 To i

@@ -19,12 +19,12 @@ Module MjerichoActors1L3
         Dim num(16) As Integer
         x = 1
         num(i) = 1
-        ' Runs until each index 1 to 16 holds a distinct value. Each draw is checked against
+        ' Runs until each index 1 to 15 holds a distinct value. Each draw is checked against
         ' num(1..x), where num(x) is still 0 and cannot match.
-        While x <= 16
+        While x <= 15
             Randomize()
-            ' Rnd is below 1, so this yields 1 to 16; e.g. 0.5 gives Int(9.0) = 9.
-            r1 = Int((16 * Rnd()) + 1)
+            ' Rnd is below 1, so this yields 1 to 15; e.g. 0.5 gives Int(8.5) = 8.
+            r1 = Int((15 * Rnd()) + 1)
             For i = 1 To x
                 If num(i) = r1 Then
                     d = True

@@ -13,8 +13,8 @@ Module MjerichoCastL3
         End If
     End Sub 'third level first puzzle game blocks
     ''' <summary>
-    ''' Builds a random order of 1 to 16 in slots 1 to 16. Only slots 1 to 15 are put on buttons,
-    ''' and b16 is always set blank.
+    ''' Builds a random order of 1 to 15 in slots 1 to 15, one for each of b1 to b15, and b16 is
+    ''' always set blank.
     ''' </summary>
     Sub jc3rLev2()
         Dim LevelarraySizeOne(16) As Integer
@@ -26,10 +26,11 @@ Module MjerichoCastL3
         k = 1
         ' m is 0 at this point, so only the unused index 0 is set.
         LevelarraySizeOne(m) = 1
-        Do Until k > 16
+        Do Until k > 15
             Randomize()
-            ' Example: a Rnd of 0.5 gives 16 * 0.5 + 1 = 9. The result always runs from 1 to 16.
-            num = Int((16 - 1 + 1) * Rnd() + 1)
+            ' Example: a Rnd of 0.5 gives Int(15 * 0.5 + 1) = 8. The result always runs from 1 to
+            ' 15.
+            num = Int((15 - 1 + 1) * Rnd() + 1)
             ' Including index k is harmless because that slot is still 0 and no draw is 0.
             For m = 1 To k
                 If (LevelarraySizeOne(m) = num) Then

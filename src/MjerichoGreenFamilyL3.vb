@@ -26,10 +26,10 @@ Module MjerichoGreenFamilyL3
         n(x) = 1
 
         'then number to the rest of the array 
-        Do While num <= 16
+        Do While num <= 15
             Randomize()
-            ' Rnd is in [0,1), so r is 1 to 16: Rnd 0 gives 1, Rnd 0.99 gives Int(16.84) = 16.
-            r = Int(((16 * Rnd()) + 1))
+            ' Rnd is in [0,1), so r is 1 to 15: Rnd 0 gives 1, Rnd 0.99 gives Int(15.85) = 15.
+            r = Int(((15 * Rnd()) + 1))
             ' n(num) is still 0 here and never equals r, so r is only compared against values
             ' already kept.
             For x = 1 To num
@@ -38,7 +38,7 @@ Module MjerichoGreenFamilyL3
                     Exit For
                 End If
             Next x
-            ' A repeat is dropped and redrawn without advancing num, so the loop ends only once 16
+            ' A repeat is dropped and redrawn without advancing num, so the loop ends only once 15
             ' distinct values are kept.
             If err = True Then
                 err = False

@@ -19,7 +19,7 @@ Module MjerichoRallyPointL3
     Sub jrp3rLev2()
         ' Draws the numbers 1 to ni with no repeats into n(1) to n(ni); nw is the lowest value
         ' drawn.
-        Const ni As Short = 16, nw As Short = 1
+        Const ni As Short = 15, nw As Short = 1
         Dim i As Integer, j As Integer, flag As Boolean
         Dim num As Integer
         Dim n(ni) As Integer
@@ -28,8 +28,8 @@ Module MjerichoRallyPointL3
         n(j) = 1
         While i <= ni
             Randomize()
-            ' Rnd is below 1, so the result stays in 1 to 16; for example Rnd = 0.5 gives Int(8) +
-            ' 1 = 9.
+            ' Rnd is below 1, so the result stays in 1 to 15; for example Rnd = 0.5 gives Int(7.5) +
+            ' 1 = 8.
             num = CInt(Int((ni * Rnd()) + nw))
             ' A repeated number is thrown away and drawn again, so later draws take more tries as
             ' fewer values remain. n(i) is still zero when checked, so it never matches.
