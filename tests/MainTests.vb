@@ -62,4 +62,18 @@ Public Class MainTests
         Assert.True(main.Visible)
     End Sub
 
+    <Fact>
+    Public Sub WebsiteHandsItsUrlToXdgOpen()
+        Dim log = IO.Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("XDG_OPEN_LOG", log)
+        Dim main = ShowMain()
+        main.WebsiteToolStripMenuItem.PerformClick()
+        Dim waited = Diagnostics.Stopwatch.StartNew()
+        While Not IO.File.ReadAllText(log).Contains("http://trivia-site.example") AndAlso waited.ElapsedMilliseconds < 5000
+            Threading.Thread.Sleep(100)
+        End While
+        Assert.Contains("http://trivia-site.example", IO.File.ReadAllText(log))
+        Assert.True(main.Visible)
+    End Sub
+
 End Class
