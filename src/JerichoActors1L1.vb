@@ -44,6 +44,7 @@ Public Class JerichoActors1L1
     End Sub
 
     Private Sub ShowHelperToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShowHelperToolStripMenuItem.Click
+        If Panel1.BackgroundImage IsNot Nothing Then Panel1.BackgroundImage.Dispose()
         ' The menu text is this toggle's only state, so these literals must match the one set in
         ' Load.
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then

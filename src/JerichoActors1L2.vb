@@ -80,6 +80,7 @@ Public Class JerichoActors1L2
     End Sub
 
     Private Sub ShowHelperToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShowHelperToolStripMenuItem.Click
+        If Panel1.BackgroundImage IsNot Nothing Then Panel1.BackgroundImage.Dispose()
         ' The menu text is the only record of whether the helper is shown, so this string and
         ' those set below and in Load must match exactly.
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then

@@ -138,6 +138,7 @@ Public Class JerichoActors1L3
     ''' "Show Helper" to keep it in step with Panel1 being hidden.
     ''' </summary>
     Private Sub ShowHelperToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowHelperToolStripMenuItem.Click
+        If Panel1.BackgroundImage IsNot Nothing Then Panel1.BackgroundImage.Dispose()
         ' Panel1 covers exactly the tile area, from (22,42) at 400x400. It was added to Controls
         ' first, so it sits on top and hides the tiles and takes their clicks while visible.
         If (Me.ShowHelperToolStripMenuItem.Text = "Hide Helper") Then

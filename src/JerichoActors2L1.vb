@@ -38,6 +38,7 @@ Public Class JerichoActors2L1
     End Sub
 
     Private Sub ShowHelperToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowHelperToolStripMenuItem.Click
+        If Panel1.BackgroundImage IsNot Nothing Then Panel1.BackgroundImage.Dispose()
         ' The helper state lives only in the menu text, so this string must match the one set
         ' below exactly.
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then

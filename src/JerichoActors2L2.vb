@@ -71,6 +71,7 @@ Public Class JerichoActors2L2
         ja2crLev1()
     End Sub
     Private Sub ShowHelperToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShowHelperToolStripMenuItem.Click
+        If Panel1.BackgroundImage IsNot Nothing Then Panel1.BackgroundImage.Dispose()
 
         ' The menu text is the only toggle state, so it must stay exactly "Show Helper" or "Hide
         ' Helper".

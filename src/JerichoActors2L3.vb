@@ -135,6 +135,7 @@ Public Class JerichoActors2L3
     End Sub
 
     Private Sub ShowHelperToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowHelperToolStripMenuItem.Click
+        If Panel1.BackgroundImage IsNot Nothing Then Panel1.BackgroundImage.Dispose()
         ' The caption is the only record of whether the helper is shown, so "Hide Helper" means
         ' the panel is visible now.
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then

@@ -34,6 +34,7 @@ Public Class JerichoCastL1
   End Sub
 
   Private Sub ShowHelperToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowHelperToolStripMenuItem.Click
+    If Panel1.BackgroundImage IsNot Nothing Then Panel1.BackgroundImage.Dispose()
     ' The menu text is the only record of whether the guide is showing, so Load must set it to
     ' agree with the hidden panel.
     If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then

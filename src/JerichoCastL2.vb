@@ -94,6 +94,7 @@ Public Class JerichoCastL2
 
     End Sub
     Private Sub ShowHelperToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowHelperToolStripMenuItem.Click
+        If Panel1.BackgroundImage IsNot Nothing Then Panel1.BackgroundImage.Dispose()
 
         ' The menu text is the only record of whether the helper shows, so these captions and the
         ' one set in Load must match exactly.

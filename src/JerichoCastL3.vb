@@ -116,6 +116,7 @@ Public Class JerichoCastL3
     End Sub
 
     Private Sub ShowHelperToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ShowHelperToolStripMenuItem.Click
+        If Panel1.BackgroundImage IsNot Nothing Then Panel1.BackgroundImage.Dispose()
         ' The toggle keeps its state only in the menu text, so this string must match the text set
         ' below exactly.
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then

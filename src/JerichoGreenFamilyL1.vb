@@ -42,6 +42,7 @@ Public Class JerichoGreenFamilyL1
     ''' Load exactly. Panel1 covers all four tiles and sits above them.
     ''' </summary>
     Private Sub ShowHelperToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShowHelperToolStripMenuItem.Click
+        If Panel1.BackgroundImage IsNot Nothing Then Panel1.BackgroundImage.Dispose()
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then
             ' This relative path resolves against the working directory, and a missing file
             ' throws.

@@ -59,6 +59,7 @@ Public Class JerichoGreenFamilyL2
     End Sub
 
     Private Sub ShowHelperToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShowHelperToolStripMenuItem.Click
+        If Panel1.BackgroundImage IsNot Nothing Then Panel1.BackgroundImage.Dispose()
         ' The menu text is the only record of whether the helper is shown, so it must match the
         ' strings used here and in the Load handler.
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then

@@ -137,6 +137,7 @@ Public Class JerichoGreenFamilyL3
 
 
     Private Sub ShowHelperToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ShowHelperToolStripMenuItem.Click
+        If Panel1.BackgroundImage IsNot Nothing Then Panel1.BackgroundImage.Dispose()
         ' The menu text is the only record of whether the preview is showing, so Load resets it
         ' along with Panel1.Visible.
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then

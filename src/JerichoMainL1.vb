@@ -32,6 +32,7 @@ Public Class JerichoMainL1
     End Sub
 
     Private Sub ShowHelperToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowHelperToolStripMenuItem.Click
+        If Panel1.BackgroundImage IsNot Nothing Then Panel1.BackgroundImage.Dispose()
         ' The caption doubles as the toggle state; it must equal "Hide Helper" exactly, or the
         ' panel can never be hidden again.
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then

@@ -116,6 +116,7 @@ Public Class JerichoMainL3
         MjerichoMainL3.jm3rLev2()
     End Sub
     Private Sub ShowHelperToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ShowHelperToolStripMenuItem.Click
+        If Panel1.BackgroundImage IsNot Nothing Then Panel1.BackgroundImage.Dispose()
         ' The menu text doubles as the toggle state, so these strings must match the ones set here
         ' and in the load handler exactly; "Hide Helper" means the picture is currently showing.
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then

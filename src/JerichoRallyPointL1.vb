@@ -30,6 +30,7 @@ Public Class JerichoRallyPointL1
         Panel1.Visible = False 'Initialize helper bg invisible
     End Sub
     Private Sub ShowHelperToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShowHelperToolStripMenuItem.Click
+        If Panel1.BackgroundImage IsNot Nothing Then Panel1.BackgroundImage.Dispose()
         ' The menu text is the toggle state, so it must match exactly.
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then
             ' This relative path resolves against the working directory.

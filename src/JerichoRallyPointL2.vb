@@ -79,6 +79,7 @@ Public Class JerichoRallyPointL2
     End Sub
 
     Private Sub ShowHelperToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShowHelperToolStripMenuItem.Click
+        If Panel1.BackgroundImage IsNot Nothing Then Panel1.BackgroundImage.Dispose()
 
         ' The helper's shown state lives only in this menu text, so the labels here and in Load
         ' must match exactly or the toggle sticks.

@@ -118,6 +118,7 @@ Public Class JerichoRallyPointL3
         MjerichoRallyPointL3.jrp3rLev2()
     End Sub
     Private Sub ShowHelperToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ShowHelperToolStripMenuItem.Click
+        If Panel1.BackgroundImage IsNot Nothing Then Panel1.BackgroundImage.Dispose()
         ' The menu text holds the toggle state, so this string must match the one set below
         ' exactly.
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then

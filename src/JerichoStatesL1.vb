@@ -44,6 +44,7 @@ Public Class JerichoStatesL1
     End Sub
 
     Private Sub ShowHelperToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShowHelperToolStripMenuItem.Click
+        If Panel1.BackgroundImage IsNot Nothing Then Panel1.BackgroundImage.Dispose()
         ' The menu text is the only record of whether the helper is shown.
         If Me.ShowHelperToolStripMenuItem.Text = "Hide Helper" Then
             ' The path is relative to the working directory; FromFile throws if the file is

@@ -80,6 +80,7 @@ Public Class JerichoStatesL2
     End Sub
 
     Private Sub ShowHelperToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShowHelperToolStripMenuItem.Click
+        If Panel1.BackgroundImage IsNot Nothing Then Panel1.BackgroundImage.Dispose()
         ' Changing either caption string breaks this toggle.
         If Me.ShowHelperToolStripMenuItem.Text = "Hide Helper" Then
             Me.Panel1.BackgroundImage = Image.FromFile("images/jerichostates/Level2/jerichostates.png")

@@ -153,6 +153,7 @@ Public Class JerichoStatesL3
     End Sub
 
     Private Sub ShowHelperToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowHelperToolStripMenuItem.Click
+        If Panel1.BackgroundImage IsNot Nothing Then Panel1.BackgroundImage.Dispose()
         If ShowHelperToolStripMenuItem.Text = "Hide Helper" Then
 
             ' The relative path is resolved against the process's current directory, not the

@@ -37,6 +37,7 @@ Module MJerichoActors1L1
                 x = x + 1
             End If
         End While
+        MakeSolvable(num, 3)
         ' The integer becomes Text such as "2", which the win check compares as a string.
         JerichoActors1L1.b1.Text = num(1)
         JerichoActors1L1.b1.BackgroundImage = Image.FromFile("images/jerichoactors1/level1/" & num(1) & ".gif")

@@ -37,6 +37,7 @@ Module MJerichoActors1L2
                 x = x + 1
             End If
         End While
+        MakeSolvable(num, 8)
         JerichoActors1L2.b1.Text = num(1)
         JerichoActors1L2.b1.BackgroundImage = Image.FromFile("images/jerichoactors1/Level2/" & num(1) & ".gif")
         JerichoActors1L2.b2.Text = num(2)

@@ -37,6 +37,7 @@ Module MJerichoActors2L1
                 x = x + 1
             End If
         End While
+        MakeSolvable(num, 3)
         JerichoActors2L1.b1.Text = num(1)
         JerichoActors2L1.b1.BackgroundImage = Image.FromFile("images/jerichoactors2/level1/" & num(1) & ".gif")
         JerichoActors2L1.b2.Text = num(2)

@@ -60,6 +60,7 @@ Module MJerichoActors2L2
             End If
 
         Loop
+        MakeSolvable(ja2cso, 8)
 
         ' The Integer becomes text such as "3", which is what the win check compares against.
         JerichoActors2L2.b1.Text = ja2cso(1)

@@ -60,6 +60,7 @@ Module MjerichoActors2L3
             End If
 
         Loop
+        MakeSolvable(ja3cso, 15)
 
         ' Text receives the number as a string such as "12", matching the strings compared in
         ' ja23fnLev2.

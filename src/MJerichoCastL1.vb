@@ -53,6 +53,7 @@ Module MJerichoCastL1
             End If
 
         Loop
+        MakeSolvable(jc1cso, 3)
 
 
         JerichoCastL1.b1.Text = jc1cso(1)

@@ -55,6 +55,7 @@ Module MJerichoCastL2
             End If
 
         Loop
+        MakeSolvable(jccso, 8)
 
         ' The number converts to a string like "6", the form the win check compares.
         JerichoCastL2.b1.Text = jccso(1)

@@ -43,6 +43,7 @@ Module MJerichoGreenFamilyL1
                 k = k + 1
             End If
         Loop
+        MakeSolvable(abc, 3)
         JerichoGreenFamilyL1.b1.Text = abc(1)
         JerichoGreenFamilyL1.b1.BackgroundImage = Image.FromFile("images/jerichogreen/level1/" & abc(1) & ".gif")
         JerichoGreenFamilyL1.b2.Text = abc(2)

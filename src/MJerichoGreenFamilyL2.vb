@@ -45,6 +45,7 @@ Module MJerichoGreenFamilyL2
                 k = k + 1
             End If
         Loop
+        MakeSolvable(abc, 8)
         JerichoGreenFamilyL2.b1.Text = abc(1)
         JerichoGreenFamilyL2.b1.BackgroundImage = Image.FromFile("images/jerichogreen/Level2/" & abc(1) & ".gif")
         JerichoGreenFamilyL2.b2.Text = abc(2)

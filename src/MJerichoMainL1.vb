@@ -40,6 +40,7 @@ Module MJerichoMainL1
                 num = num + 1
             End If
         Loop
+        MakeSolvable(n, 3)
         JerichoMainL1.b1.Text = n(1)
         JerichoMainL1.b1.BackgroundImage = Image.FromFile("images/jerichomain/level1/" & n(1) & ".gif")
         JerichoMainL1.b2.Text = n(2)

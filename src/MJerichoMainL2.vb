@@ -42,6 +42,7 @@ Module MJerichoMainL2
                 num = num + 1
             End If
         Loop
+        MakeSolvable(n, 8)
         ' The number is stored as text; the win check compares these strings.
         JerichoMainL2.b1.Text = n(1)
         JerichoMainL2.b1.BackgroundImage = Image.FromFile("images/jerichomain/Level2/" & n(1) & ".gif")

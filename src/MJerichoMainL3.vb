@@ -44,6 +44,7 @@ Module MjerichoMainL3
                 i = i + 1
             End If
         End While
+        MakeSolvable(nums, 15)
 
         ' Text and image come from the same number, so a tile's label matches its picture.
         JerichoMainL3.b1.Text = nums(1)

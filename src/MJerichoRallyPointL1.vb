@@ -40,6 +40,7 @@ Module MJerichoRallyPointL1
                 i = i + 1
             End If
         End While
+        MakeSolvable(nums, 3)
 
         JerichoRallyPointL1.b1.Text = nums(1)
         JerichoRallyPointL1.b1.BackgroundImage = Image.FromFile("images/jerichorallypoint/level1/" & nums(1) & ".gif")

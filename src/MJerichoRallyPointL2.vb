@@ -41,6 +41,7 @@ Module MJerichoRallyPointL2
                 i = i + 1
             End If
         End While
+        MakeSolvable(nums, 8)
 
         JerichoRallyPointL2.b1.Text = nums(1)
         JerichoRallyPointL2.b1.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level2/" & nums(1) & ".gif")

@@ -38,6 +38,7 @@ Module MjerichoActors1L3
                 x = x + 1
             End If
         End While
+        MakeSolvable(num, 15)
         ' Integer values become Text such as "12", which the win check compares as strings.
         JerichoActors1L3.b1.Text = num(1)
         JerichoActors1L3.b1.BackgroundImage = Image.FromFile("images/jerichoactors1/Level3/" & num(1) & ".gif")

@@ -47,6 +47,7 @@ Module MjerichoCastL3
                 k = k + 1
             End If
         Loop
+        MakeSolvable(LevelarraySizeOne, 15)
         ' The Integer converts implicitly to Text, so 12 becomes "12", which the solution check
         ' compares as a string.
         JerichoCastL3.b1.Text = LevelarraySizeOne(1)

@@ -47,6 +47,7 @@ Module MjerichoGreenFamilyL3
                 num = num + 1
             End If
         Loop
+        MakeSolvable(n, 15)
         ' Text gets the number as a string such as "7"; the win check compares these strings, not
         ' the images.
         JerichoGreenFamilyL3.b1.Text = n(1)

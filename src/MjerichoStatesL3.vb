@@ -43,6 +43,7 @@ Module MjerichoStatesL3
             End If
 
         Loop
+        MakeSolvable(RandNums, 15)
         ' The tile number is kept as text. The move and win checks compare it against "" and "1"
         ' to "15".
         JerichoStatesL3.b1.Text = RandNums(1)

@@ -46,6 +46,7 @@ Module MjerichoRallyPointL3
                 i += 1
             End If
         End While
+        MakeSolvable(n, ni)
         ' Each button's Text and picture come from the same number; the solved check compares
         ' these Texts as strings.
         JerichoRallyPointL3.b1.Text = n(1)

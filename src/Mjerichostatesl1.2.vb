@@ -37,6 +37,7 @@ Module MJerichoStatesL1
                 i += 1
             End If
         End While
+        MakeSolvable(n, ni)
         JerichoStatesL1.b1.Text = n(1)
         JerichoStatesL1.b1.BackgroundImage = Image.FromFile("images/jerichostates/level1/" & n(1) & ".gif")
         JerichoStatesL1.b2.Text = n(2)

@@ -37,6 +37,7 @@ Module MJerichoStatesL2
                 i += 1
             End If
         End While
+        MakeSolvable(n, ni)
         JerichoStatesL2.b1.Text = n(1)
         ' Image.FromFile resolves the path from the current directory and throws if the picture is
         ' missing.

@@ -57,7 +57,7 @@ Public Class frmactorscramble
     Private Sub btnGuess_Click(sender As Object, e As EventArgs) Handles btnGuess.Click
         ' Only surrounding spaces are forgiven. Inner spacing and punctuation must match the
         ' stored name exactly.
-        If tbguess.Text.Trim = tempword Then
+        If String.Equals(tbguess.Text.Trim, tempword) Then
             MessageBox.Show("Correct", "Word Guess", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Else
             MessageBox.Show("Incorrect", "Word Guess", MessageBoxButtons.OK, MessageBoxIcon.Error)

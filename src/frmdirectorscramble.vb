@@ -41,6 +41,6 @@ Public Class frmdirectorscramble
 
     Private Sub btnGuess_Click(sender As Object, e As EventArgs) Handles btnGuess.Click
         ' Only the guess is trimmed, and the match is case-sensitive.
-        If tbguess.Text.Trim = tempword Then MessageBox.Show("Correct", "Word Guess", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) Else MessageBox.Show("Incorrect", "Word Guess", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        If String.Equals(tbguess.Text.Trim, tempword) Then MessageBox.Show("Correct", "Word Guess", MessageBoxButtons.OK, MessageBoxIcon.Exclamation) Else MessageBox.Show("Incorrect", "Word Guess", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 End Class

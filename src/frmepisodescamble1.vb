@@ -44,7 +44,7 @@ Public Class frmepisodescamble1
     Private Sub btnGuess_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGuess.Click
         ' The match is case-sensitive after trimming. List entries are all lowercase, so "Pilot"
         ' is judged incorrect.
-        If tbguess.Text.Trim = tempword Then
+        If String.Equals(tbguess.Text.Trim, tempword) Then
             MessageBox.Show("Correct", "Word Guess", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If

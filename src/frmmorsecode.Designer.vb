@@ -83,7 +83,7 @@ Partial Class frmmorsecode
         Me.Controls.Add(Me.btnSelect)
         Me.Name = "frmepisodescamble1"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Episode Scramble"
+        Me.Text = "Morse Code Scramble"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

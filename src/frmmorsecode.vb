@@ -74,7 +74,7 @@ Public Class frmmorsecode
 
     Private Sub btnGuess_Click(sender As Object, e As EventArgs) Handles btnGuess.Click
         ' Trim strips outer whitespace only; inner spaces must match the entry.
-        If tbguess.Text.Trim = tempword Then
+        If String.Equals(tbguess.Text.Trim, tempword) Then
             MessageBox.Show("Correct", "Word Guess", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Else
             MessageBox.Show("Incorrect", "Word Guess", MessageBoxButtons.OK, MessageBoxIcon.Error)

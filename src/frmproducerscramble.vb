@@ -70,7 +70,7 @@ Public Class frmproducerscramble
     Private Sub btnGuess_Click(sender As Object, e As EventArgs) Handles btnGuess.Click
         ' Only outer whitespace is trimmed; inner spaces and dots, as in "J. Miller Tobin", must
         ' match.
-        If tbguess.Text.Trim = tempword Then
+        If String.Equals(tbguess.Text.Trim, tempword) Then
             MessageBox.Show("Correct", "Word Guess", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Else
             MessageBox.Show("Incorrect", "Word Guess", MessageBoxButtons.OK, MessageBoxIcon.Error)

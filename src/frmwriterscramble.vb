@@ -47,7 +47,7 @@ Public Class frmwriterscramble
 
     Private Sub btnGuess_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGuess.Click
         ' The comparison is case-sensitive, and only spaces around the guess are ignored.
-        If tbguess.Text.Trim = tempword Then
+        If String.Equals(tbguess.Text.Trim, tempword) Then
             MessageBox.Show("Correct", "Word Guess", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Else
             MessageBox.Show("Incorrect", "Word Guess", MessageBoxButtons.OK, MessageBoxIcon.Error)

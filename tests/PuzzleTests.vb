@@ -55,12 +55,25 @@ Public Class PuzzleTests
         Play(Forms.JerichoMainL3, 16, "You Beat Level Three, Try Another Puzzle")
     End Sub
 
+    ''' <summary>
+    ''' Each shuffle deals every tile once with the blank last, in an even order: sliding can
+    ''' reach only those from the solved board, so an odd one could never be won.
+    ''' </summary>
     <Fact>
-    Public Sub LevelThreeShufflesShowNoSixteen()
-        For Each puzzle As Form In {Forms.JerichoMainL3, Forms.JerichoActors1L3, Forms.JerichoActors2L3, Forms.JerichoCastL3, Forms.JerichoGreenFamilyL3, Forms.JerichoRallyPointL3}
+    Public Sub ShufflesDealEachTileOnceOnASolvableBoard()
+        For Each puzzle As Form In {Forms.JerichoActors1L1, Forms.JerichoActors1L2, Forms.JerichoActors1L3, Forms.JerichoActors2L1, Forms.JerichoActors2L2, Forms.JerichoActors2L3,
+                                    Forms.JerichoCastL1, Forms.JerichoCastL2, Forms.JerichoCastL3, Forms.JerichoGreenFamilyL1, Forms.JerichoGreenFamilyL2, Forms.JerichoGreenFamilyL3,
+                                    Forms.JerichoMainL1, Forms.JerichoMainL2, Forms.JerichoMainL3, Forms.JerichoRallyPointL1, Forms.JerichoRallyPointL2, Forms.JerichoRallyPointL3,
+                                    Forms.JerichoStatesL1, Forms.JerichoStatesL2, Forms.JerichoStatesL3}
             puzzle.Show()
-            For shuffle = 1 To 3
-                Assert.DoesNotContain("16", Tiles(puzzle, 16).Select(Function(t) t.Text))
+            Dim size = If(puzzle.Controls.Find("b16", True).Any, 16, If(puzzle.Controls.Find("b9", True).Any, 9, 4))
+            For shuffle = 1 To 8
+                Dim b = Tiles(puzzle, size)
+                Dim dealt = b.Take(size - 1).Select(Function(t) CInt(t.Text)).ToArray
+                Assert.Equal(Enumerable.Range(1, size - 1), dealt.OrderBy(Function(n) n))
+                Assert.Equal("", b(size - 1).Text)
+                Dim inversions = Enumerable.Range(0, size - 1).Sum(Function(i) dealt.Skip(i + 1).Count(Function(n) n < dealt(i)))
+                Assert.True(inversions Mod 2 = 0, puzzle.Name & " dealt " & String.Join(" ", dealt))
                 CType(puzzle.GetType.GetProperty("RandomToolStripMenuItem", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(puzzle), ToolStripMenuItem).PerformClick()
             Next
         Next
