@@ -7,6 +7,7 @@ Module MJerichoActors1L1
     Sub ja11cblev1(ByRef bt1 As Button, ByRef bt2 As Button)
         If bt2.Text = "" Then
             bt2.Text = bt1.Text
+            If bt2.BackgroundImage IsNot Nothing Then bt2.BackgroundImage.Dispose()
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
             bt1.BackgroundImage = My.Resources.mc1
@@ -38,6 +39,7 @@ Module MJerichoActors1L1
             End If
         End While
         MakeSolvable(num, 3)
+        ReleaseTileImages(JerichoActors1L1)
         ' The integer becomes Text such as "2", which the win check compares as a string.
         JerichoActors1L1.b1.Text = num(1)
         JerichoActors1L1.b1.BackgroundImage = Image.FromFile("images/jerichoactors1/level1/" & num(1) & ".gif")

@@ -7,6 +7,7 @@ Module MJerichoActors1L2
     Sub ja12cblev1(ByRef bt1 As Button, ByRef bt2 As Button)
         If bt2.Text = "" Then
             bt2.Text = bt1.Text
+            If bt2.BackgroundImage IsNot Nothing Then bt2.BackgroundImage.Dispose()
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
             bt1.BackgroundImage = Image.FromFile("images/jerichoactors1/Level2/9.gif")
@@ -38,6 +39,7 @@ Module MJerichoActors1L2
             End If
         End While
         MakeSolvable(num, 8)
+        ReleaseTileImages(JerichoActors1L2)
         JerichoActors1L2.b1.Text = num(1)
         JerichoActors1L2.b1.BackgroundImage = Image.FromFile("images/jerichoactors1/Level2/" & num(1) & ".gif")
         JerichoActors1L2.b2.Text = num(2)

@@ -7,6 +7,7 @@ Module MJerichoActors2L1
     Sub ja21cblev1(ByRef bt1 As Button, ByRef bt2 As Button)
         If bt2.Text = "" Then
             bt2.Text = bt1.Text
+            If bt2.BackgroundImage IsNot Nothing Then bt2.BackgroundImage.Dispose()
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
             bt1.BackgroundImage = Image.FromFile("images/jerichoactors2/level1/4.gif")
@@ -38,6 +39,7 @@ Module MJerichoActors2L1
             End If
         End While
         MakeSolvable(num, 3)
+        ReleaseTileImages(JerichoActors2L1)
         JerichoActors2L1.b1.Text = num(1)
         JerichoActors2L1.b1.BackgroundImage = Image.FromFile("images/jerichoactors2/level1/" & num(1) & ".gif")
         JerichoActors2L1.b2.Text = num(2)

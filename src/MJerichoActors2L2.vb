@@ -9,6 +9,7 @@ Module MJerichoActors2L2
 
         If bt2.Text = "" Then
             bt2.Text = bt1.Text
+            If bt2.BackgroundImage IsNot Nothing Then bt2.BackgroundImage.Dispose()
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
             ' The vacated button always shows 9.gif, the picture used for the empty slot on this
@@ -61,6 +62,7 @@ Module MJerichoActors2L2
 
         Loop
         MakeSolvable(ja2cso, 8)
+        ReleaseTileImages(JerichoActors2L2)
 
         ' The Integer becomes text such as "3", which is what the win check compares against.
         JerichoActors2L2.b1.Text = ja2cso(1)

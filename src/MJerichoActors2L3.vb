@@ -9,6 +9,7 @@ Module MjerichoActors2L3
 
         If bt2.Text = "" Then
             bt2.Text = bt1.Text
+            If bt2.BackgroundImage IsNot Nothing Then bt2.BackgroundImage.Dispose()
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
             ' The vacated button gets 16.gif, the image used for the blank on this 4x4 board.
@@ -61,6 +62,7 @@ Module MjerichoActors2L3
 
         Loop
         MakeSolvable(ja3cso, 15)
+        ReleaseTileImages(JerichoActors2L3)
 
         ' Text receives the number as a string such as "12", matching the strings compared in
         ' ja23fnLev2.

@@ -8,6 +8,7 @@ Module MJerichoCastL1
 
         If bt2.Text = "" Then
             bt2.Text = bt1.Text
+            If bt2.BackgroundImage IsNot Nothing Then bt2.BackgroundImage.Dispose()
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
             bt1.BackgroundImage = Image.FromFile("images/jerichocast/level1/4.gif")
@@ -54,6 +55,7 @@ Module MJerichoCastL1
 
         Loop
         MakeSolvable(jc1cso, 3)
+        ReleaseTileImages(JerichoCastL1)
 
 
         JerichoCastL1.b1.Text = jc1cso(1)

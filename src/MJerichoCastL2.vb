@@ -8,6 +8,7 @@ Module MJerichoCastL2
 
         If bt2.Text = "" Then
             bt2.Text = bt1.Text
+            If bt2.BackgroundImage IsNot Nothing Then bt2.BackgroundImage.Dispose()
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
             bt1.BackgroundImage = Image.FromFile("images/jerichocast/Level2/9.gif")
@@ -56,6 +57,7 @@ Module MJerichoCastL2
 
         Loop
         MakeSolvable(jccso, 8)
+        ReleaseTileImages(JerichoCastL2)
 
         ' The number converts to a string like "6", the form the win check compares.
         JerichoCastL2.b1.Text = jccso(1)

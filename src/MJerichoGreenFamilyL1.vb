@@ -6,6 +6,7 @@ Module MJerichoGreenFamilyL1
     Sub jg1cblev1(ByRef bt1 As Button, ByRef bt2 As Button)
         If bt2.Text = "" Then
             bt2.Text = bt1.Text
+            If bt2.BackgroundImage IsNot Nothing Then bt2.BackgroundImage.Dispose()
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
             ' The vacated cell gets the blank picture, 4.gif, read from a path relative to the
@@ -44,6 +45,7 @@ Module MJerichoGreenFamilyL1
             End If
         Loop
         MakeSolvable(abc, 3)
+        ReleaseTileImages(JerichoGreenFamilyL1)
         JerichoGreenFamilyL1.b1.Text = abc(1)
         JerichoGreenFamilyL1.b1.BackgroundImage = Image.FromFile("images/jerichogreen/level1/" & abc(1) & ".gif")
         JerichoGreenFamilyL1.b2.Text = abc(2)

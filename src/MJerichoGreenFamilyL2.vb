@@ -6,6 +6,7 @@ Module MJerichoGreenFamilyL2
     Sub cblev1(ByRef bt1 As Button, ByRef bt2 As Button)
         If bt2.Text = "" Then 
             bt2.Text = bt1.Text 
+            If bt2.BackgroundImage IsNot Nothing Then bt2.BackgroundImage.Dispose()
             bt2.BackgroundImage = bt1.BackgroundImage 
             bt1.Text = ""
             ' 9.gif is the blank tile picture for the 3x3 board.
@@ -46,6 +47,7 @@ Module MJerichoGreenFamilyL2
             End If
         Loop
         MakeSolvable(abc, 8)
+        ReleaseTileImages(JerichoGreenFamilyL2)
         JerichoGreenFamilyL2.b1.Text = abc(1)
         JerichoGreenFamilyL2.b1.BackgroundImage = Image.FromFile("images/jerichogreen/Level2/" & abc(1) & ".gif")
         JerichoGreenFamilyL2.b2.Text = abc(2)

@@ -7,6 +7,7 @@ Module MJerichoMainL1
     Sub jm1cblev1(ByRef bt1 As Button, ByRef bt2 As Button) ' changes the images
         If bt2.Text = "" Then
             bt2.Text = bt1.Text
+            If bt2.BackgroundImage IsNot Nothing Then bt2.BackgroundImage.Dispose()
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
             bt1.BackgroundImage = Image.FromFile("images/jerichomain/level1/4.gif")
@@ -41,6 +42,7 @@ Module MJerichoMainL1
             End If
         Loop
         MakeSolvable(n, 3)
+        ReleaseTileImages(JerichoMainL1)
         JerichoMainL1.b1.Text = n(1)
         JerichoMainL1.b1.BackgroundImage = Image.FromFile("images/jerichomain/level1/" & n(1) & ".gif")
         JerichoMainL1.b2.Text = n(2)

@@ -7,6 +7,7 @@ Module MJerichoMainL2
     Sub jmcblev1(ByRef bt1 As Button, ByRef bt2 As Button) ' changes the images
         If bt2.Text = "" Then
             bt2.Text = bt1.Text
+            If bt2.BackgroundImage IsNot Nothing Then bt2.BackgroundImage.Dispose()
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
             bt1.BackgroundImage = Image.FromFile("images/jerichomain/Level2/9.gif")
@@ -43,6 +44,7 @@ Module MJerichoMainL2
             End If
         Loop
         MakeSolvable(n, 8)
+        ReleaseTileImages(JerichoMainL2)
         ' The number is stored as text; the win check compares these strings.
         JerichoMainL2.b1.Text = n(1)
         JerichoMainL2.b1.BackgroundImage = Image.FromFile("images/jerichomain/Level2/" & n(1) & ".gif")

@@ -7,6 +7,7 @@ Module MjerichoMainL3
     Public Sub jm3cblev2(ByRef bt1 As Button, ByRef bt2 As Button)
         If bt2.Text = "" Then
             bt2.Text = bt1.Text
+            If bt2.BackgroundImage IsNot Nothing Then bt2.BackgroundImage.Dispose()
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
             ' The vacated button takes 16.gif, the same blank image jm3rLev2 gives b16.
@@ -45,6 +46,7 @@ Module MjerichoMainL3
             End If
         End While
         MakeSolvable(nums, 15)
+        ReleaseTileImages(JerichoMainL3)
 
         ' Text and image come from the same number, so a tile's label matches its picture.
         JerichoMainL3.b1.Text = nums(1)

@@ -6,6 +6,7 @@ Module MJerichoRallyPointL1
     Public Sub jrp1cblev1(ByRef bt1 As Button, ByRef bt2 As Button)
         If bt2.Text = "" Then
             bt2.Text = bt1.Text
+            If bt2.BackgroundImage IsNot Nothing Then bt2.BackgroundImage.Dispose()
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
             bt1.BackgroundImage = Image.FromFile("images/jerichorallypoint/level1/4.gif")
@@ -41,6 +42,7 @@ Module MJerichoRallyPointL1
             End If
         End While
         MakeSolvable(nums, 3)
+        ReleaseTileImages(JerichoRallyPointL1)
 
         JerichoRallyPointL1.b1.Text = nums(1)
         JerichoRallyPointL1.b1.BackgroundImage = Image.FromFile("images/jerichorallypoint/level1/" & nums(1) & ".gif")

@@ -7,6 +7,7 @@ Module MJerichoRallyPointL2
     Public Sub jrpcblev1(ByRef bt1 As Button, ByRef bt2 As Button)
         If bt2.Text = "" Then
             bt2.Text = bt1.Text
+            If bt2.BackgroundImage IsNot Nothing Then bt2.BackgroundImage.Dispose()
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
             bt1.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level2/9.gif")
@@ -42,6 +43,7 @@ Module MJerichoRallyPointL2
             End If
         End While
         MakeSolvable(nums, 8)
+        ReleaseTileImages(JerichoRallyPointL2)
 
         JerichoRallyPointL2.b1.Text = nums(1)
         JerichoRallyPointL2.b1.BackgroundImage = Image.FromFile("images/jerichorallypoint/Level2/" & nums(1) & ".gif")

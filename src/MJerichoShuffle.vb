@@ -17,4 +17,16 @@ Module MJerichoShuffle
             tiles(2) = t
         End If
     End Sub
+
+    ''' <summary>
+    ''' Disposes the pictures on the board's tile buttons, which a shuffle then replaces.
+    ''' </summary>
+    Sub ReleaseTileImages(ByVal board As Form)
+        For Each tile As Control In board.Controls
+            If TypeOf tile Is Button AndAlso tile.BackgroundImage IsNot Nothing Then
+                tile.BackgroundImage.Dispose()
+                tile.BackgroundImage = Nothing
+            End If
+        Next
+    End Sub
 End Module

@@ -7,6 +7,7 @@ Module MjerichoActors1L3
     Sub ja13cblev2(ByRef bt1 As Button, ByRef bt2 As Button)
         If bt2.Text = "" Then
             bt2.Text = bt1.Text
+            If bt2.BackgroundImage IsNot Nothing Then bt2.BackgroundImage.Dispose()
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
             bt1.BackgroundImage = Image.FromFile("images/jerichoactors1/Level3/16.gif")
@@ -39,6 +40,7 @@ Module MjerichoActors1L3
             End If
         End While
         MakeSolvable(num, 15)
+        ReleaseTileImages(JerichoActors1L3)
         ' Integer values become Text such as "12", which the win check compares as strings.
         JerichoActors1L3.b1.Text = num(1)
         JerichoActors1L3.b1.BackgroundImage = Image.FromFile("images/jerichoactors1/Level3/" & num(1) & ".gif")

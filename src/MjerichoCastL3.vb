@@ -6,6 +6,7 @@ Module MjerichoCastL3
     Sub jc3cblev2(ByRef bt1 As Button, ByRef bt2 As Button)
         If bt2.Text = "" Then
             bt2.Text = bt1.Text
+            If bt2.BackgroundImage IsNot Nothing Then bt2.BackgroundImage.Dispose()
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
             ' 16.gif is the blank cell picture on the 4x4 board.
@@ -48,6 +49,7 @@ Module MjerichoCastL3
             End If
         Loop
         MakeSolvable(LevelarraySizeOne, 15)
+        ReleaseTileImages(JerichoCastL3)
         ' The Integer converts implicitly to Text, so 12 becomes "12", which the solution check
         ' compares as a string.
         JerichoCastL3.b1.Text = LevelarraySizeOne(1)

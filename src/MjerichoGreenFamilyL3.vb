@@ -7,6 +7,7 @@ Module MjerichoGreenFamilyL3
     Sub jg3cblev2(ByRef bt1 As Button, ByRef bt2 As Button) ' changes the images
         If bt2.Text = "" Then
             bt2.Text = bt1.Text
+            If bt2.BackgroundImage IsNot Nothing Then bt2.BackgroundImage.Dispose()
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
             bt1.BackgroundImage = Image.FromFile("images/jerichogreen/Level3/16.gif")
@@ -48,6 +49,7 @@ Module MjerichoGreenFamilyL3
             End If
         Loop
         MakeSolvable(n, 15)
+        ReleaseTileImages(JerichoGreenFamilyL3)
         ' Text gets the number as a string such as "7"; the win check compares these strings, not
         ' the images.
         JerichoGreenFamilyL3.b1.Text = n(1)

@@ -4,6 +4,7 @@ Module MjerichoStatesL3
         ' not checked here.
         If bt2.Text = "" Then
             bt2.Text = bt1.Text
+            If bt2.BackgroundImage IsNot Nothing Then bt2.BackgroundImage.Dispose()
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
             ' The moved-from button becomes the gap: empty text plus the blank 16.gif image.
@@ -44,6 +45,7 @@ Module MjerichoStatesL3
 
         Loop
         MakeSolvable(RandNums, 15)
+        ReleaseTileImages(JerichoStatesL3)
         ' The tile number is kept as text. The move and win checks compare it against "" and "1"
         ' to "15".
         JerichoStatesL3.b1.Text = RandNums(1)

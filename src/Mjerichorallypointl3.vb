@@ -8,6 +8,7 @@ Module MjerichoRallyPointL3
     Sub jrp3cblev2(ByRef bt1 As Windows.Forms.Button, ByRef bt2 As Windows.Forms.Button)
         If bt2.Text = "" Then
             bt2.Text = bt1.Text
+            If bt2.BackgroundImage IsNot Nothing Then bt2.BackgroundImage.Dispose()
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
             ' bt1 becomes the empty slot and gets the same picture the shuffle gives the empty
@@ -47,6 +48,7 @@ Module MjerichoRallyPointL3
             End If
         End While
         MakeSolvable(n, ni)
+        ReleaseTileImages(JerichoRallyPointL3)
         ' Each button's Text and picture come from the same number; the solved check compares
         ' these Texts as strings.
         JerichoRallyPointL3.b1.Text = n(1)

@@ -7,6 +7,7 @@ Module MJerichoStatesL1
     Sub js1cblev1(ByRef bt1 As Windows.Forms.Button, ByRef bt2 As Windows.Forms.Button)
         If bt2.Text = "" Then
             bt2.Text = bt1.Text
+            If bt2.BackgroundImage IsNot Nothing Then bt2.BackgroundImage.Dispose()
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
             bt1.BackgroundImage = Image.FromFile("images/jerichostates/level1/4.gif")
@@ -38,6 +39,7 @@ Module MJerichoStatesL1
             End If
         End While
         MakeSolvable(n, ni)
+        ReleaseTileImages(JerichoStatesL1)
         JerichoStatesL1.b1.Text = n(1)
         JerichoStatesL1.b1.BackgroundImage = Image.FromFile("images/jerichostates/level1/" & n(1) & ".gif")
         JerichoStatesL1.b2.Text = n(2)

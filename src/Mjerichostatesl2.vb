@@ -6,6 +6,7 @@ Module MJerichoStatesL2
     Sub jscblev1(ByRef bt1 As Windows.Forms.Button, ByRef bt2 As Windows.Forms.Button)
         If bt2.Text = "" Then
             bt2.Text = bt1.Text
+            If bt2.BackgroundImage IsNot Nothing Then bt2.BackgroundImage.Dispose()
             bt2.BackgroundImage = bt1.BackgroundImage
             bt1.Text = ""
             bt1.BackgroundImage = Image.FromFile("images/jerichostates/Level2/9.gif")
@@ -38,6 +39,7 @@ Module MJerichoStatesL2
             End If
         End While
         MakeSolvable(n, ni)
+        ReleaseTileImages(JerichoStatesL2)
         JerichoStatesL2.b1.Text = n(1)
         ' Image.FromFile resolves the path from the current directory and throws if the picture is
         ' missing.
