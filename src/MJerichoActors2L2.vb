@@ -37,7 +37,7 @@ Module MJerichoActors2L2
             Randomize()
 
             ' Rnd is in [0,1), so this yields 1 to 8; Rnd 0.99 gives Int(8.92) = 8.
-            ja2cnum = CInt(Int((8 * Rnd()) + 1))
+            ja2cnum = Int((8 * Rnd()) + 1)
 
             ' Slot ja2cpos is still 0 here and drawn values are at least 1, so scanning it never
             ' gives a false match.

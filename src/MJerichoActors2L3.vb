@@ -36,7 +36,7 @@ Module MjerichoActors2L3
             Randomize()
 
             ' Rnd is in [0,1), so the result is 1 to 15; Rnd 0.5 gives Int(8.5) = 8.
-            ja3cnum = CInt(Int((15 * Rnd()) + 1))
+            ja3cnum = Int((15 * Rnd()) + 1)
 
             ' ja3cso(ja3cpos) is still 0 at this point and draws are never below 1, so including
             ' it in the scan cannot match.

@@ -34,7 +34,7 @@ Module MJerichoCastL1
             Randomize()
 
             ' Yields 1 to 3; Rnd 0.4 gives Int(2.2) = 2.
-            jc1cnum = CInt(Int((3 * Rnd()) + 1))
+            jc1cnum = Int((3 * Rnd()) + 1)
 
             For jc1cidx = 1 To jc1cpos
                 If jc1cso(jc1cidx) = jc1cnum Then

@@ -34,7 +34,7 @@ Module MJerichoCastL2
             Randomize()
 
             ' Range is 1 to 8; Rnd 0.3 gives Int(3.4) = 3.
-            jccnum = CInt(Int((8 * Rnd()) + 1))
+            jccnum = Int((8 * Rnd()) + 1)
 
             For jccidx = 1 To jccpos
                 If jccso(jccidx) = jccnum Then

@@ -31,7 +31,7 @@ Module MjerichoRallyPointL3
             Randomize()
             ' Rnd is below 1, so the result stays in 1 to 15; for example Rnd = 0.5 gives Int(7.5) +
             ' 1 = 8.
-            num = CInt(Int((ni * Rnd()) + nw))
+            num = Int((ni * Rnd()) + nw)
             ' A repeated number is thrown away and drawn again, so later draws take more tries as
             ' fewer values remain. n(i) is still zero when checked, so it never matches.
             For j = 1 To i

@@ -24,7 +24,7 @@ Module MJerichoStatesL1
         While i <= ni
             Randomize()
             ' Gives 1 to 3; a repeat is redrawn until all three are used.
-            num = CInt(Int((ni * Rnd()) + nw))
+            num = Int((ni * Rnd()) + nw)
             For j = 1 To i
                 If (n(j) = num) Then
                     flag = True

@@ -24,7 +24,7 @@ Module MJerichoStatesL2
         While i <= ni
             Randomize()
             ' Rnd is below 1, so Int(8 * Rnd()) + 1 falls in 1 to 8; Rnd = 0.9 gives 7 + 1 = 8.
-            num = CInt(Int((ni * Rnd()) + nw))
+            num = Int((ni * Rnd()) + nw)
             For j = 1 To i
                 If (n(j) = num) Then
                     flag = True
